@@ -1,0 +1,138 @@
+Imports System.Drawing.Printing
+Imports System.Data.OleDb
+''' <summary>
+''' Shows one trainee's stored typing results over the certificate image, and can print that view or
+''' return to the home screen.
+''' </summary>
+Public Class Certificate
+
+
+    Dim Pth As String
+    Dim ScoreConn As New System.Data.OleDb.OleDbConnection
+    Dim ScoreDs As New DataSet
+    Dim ScoreDa As OleDbDataAdapter
+    Dim ScoreCmb As New System.Data.OleDb.OleDbCommandBuilder
+    Dim ScoreDt As New DataTable
+    Dim ScoreSql As String
+    Private Declare Unicode Function BitBlt Lib "gdi32.DLL" (ByVal hdcDest As IntPtr, _
+            ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, _
+            ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, _
+            ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
+    Dim img As Bitmap
+    Public Function CaptureForm1() As Bitmap
+        Dim ScreenGraphics As Graphics
+        Dim FormGraphics As Graphics
+        Dim FormDC As IntPtr
+        Dim ScreenDC As IntPtr
+        ScreenGraphics = Me.CreateGraphics()
+        Dim FormImage As New Bitmap(Me.ClientRectangle.Width, Me.ClientRectangle.Height, ScreenGraphics)
+        FormGraphics = Graphics.FromImage(FormImage)
+        ScreenDC = ScreenGraphics.GetHdc
+        FormDC = FormGraphics.GetHdc
+        BitBlt(FormDC, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, ScreenDC, 0, 0, &HCC0020)
+        ' Both device contexts must be released before the bitmap is saved or either Graphics is
+        ' used again.
+        ScreenGraphics.ReleaseHdc(ScreenDC)
+        FormGraphics.ReleaseHdc(FormDC)
+        FormImage.Save("c:\abc.bmp")
+        Return FormImage
+    End Function
+
+
+    Private WithEvents pd As System.Drawing.Printing.PrintDocument
+    Public Sub pd_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pd.PrintPage
+        Dim printx As Integer = e.MarginBounds.X
+        Dim printy As Integer = e.MarginBounds.Y
+        e.Graphics.DrawImage(img, printy, printx)
+        e.HasMorePages = False
+    End Sub
+
+    Private Sub Load_Score_Database()
+        Pth = My.Application.Info.DirectoryPath
+        ScoreSql = "Select * from ScoreTable where AcName = ?"
+        ScoreConn.ConnectionString = "Provider=Microsoft.jet.oledb.4.0; Data Source=" & Pth & "\SindhiTypingTutor.mdb; User Id=admin; Password=;"
+        ScoreDa = New OleDb.OleDbDataAdapter(ScoreSql, ScoreConn)
+        ' OleDb matches ? placeholders by position, not by name. The filter uses LblAcName2.Text
+        ' as it stands when the form loads.
+        ScoreDa.SelectCommand.Parameters.AddWithValue("@AcName", LblAcName2.Text)
+        ScoreDs = New DataSet
+        ScoreDa.Fill(ScoreDs, "ScoreDatabase")
+        ScoreDt = ScoreDs.Tables("ScoreDatabase")
+        ScoreCmb = New OleDb.OleDbCommandBuilder(ScoreDa)
+        Call Bind_ScoreDatabase()
+    End Sub
+    Private Sub Bind_ScoreDatabase()
+        lblstage2.DataBindings.Clear()
+        ' Bound labels show the table's current row, the first one after Fill. Column names are
+        ' matched without regard to case.
+        lblstage2.DataBindings.Add("text", ScoreDt, "Stage")
+        LblAcName2.DataBindings.Clear()
+        LblAcName2.DataBindings.Add("text", ScoreDt, "acnAME")
+        lblTotalTime2.DataBindings.Clear()
+        lblTotalTime2.DataBindings.Add("text", ScoreDt, "tOTALtIME")
+        LBLTotalStroke2.DataBindings.Clear()
+        LBLTotalStroke2.DataBindings.Add("text", ScoreDt, "tOTALSTROKE")
+        LBLWrongStroke2.DataBindings.Clear()
+        LBLWrongStroke2.DataBindings.Add("text", ScoreDt, "wRONGsTROKE")
+        LBLRightStroke2.DataBindings.Clear()
+        LBLRightStroke2.DataBindings.Add("text", ScoreDt, "RIGHTSTROKE")
+        LBLAccuracy2.DataBindings.Clear()
+        LBLAccuracy2.DataBindings.Add("text", ScoreDt, "Accuracy")
+        LBLLtrsPerSec2.DataBindings.Clear()
+        LBLLtrsPerSec2.DataBindings.Add("text", ScoreDt, "lTRSpERSEC")
+        LBLLtrsPerMin2.DataBindings.Clear()
+        LBLLtrsPerMin2.DataBindings.Add("text", ScoreDt, "LTRSpERMIN")
+        LBLBalLtrsPerMin2.DataBindings.Clear()
+        LBLBalLtrsPerMin2.DataBindings.Add("text", ScoreDt, "bALlTRSpERmIN")
+        LBLWordsPerMin2.DataBindings.Clear()
+        LBLWordsPerMin2.DataBindings.Add("text", ScoreDt, "wORDSpERmIN")
+        LBLBalWordsPerMin2.DataBindings.Clear()
+        LBLBalWordsPerMin2.DataBindings.Add("text", ScoreDt, "bALwORDSpERmIN")
+    End Sub
+
+    Private Sub pd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pd2.Click
+        ' The buttons are hidden first because the capture copies the form's painted pixels.
+        pd2.Visible = False
+        Button1.Visible = False
+        img = CaptureForm1()
+        ' Because pd is WithEvents, the new instance is handled by pd_PrintPage, which draws img.
+        ' img must therefore be set before Print.
+        pd = New PrintDocument
+
+        pd.Print()
+        Application.Exit()
+    End Sub
+    Private Sub Certificate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The overlay labels are reparented to the picture box so that Transparent shows the
+        ' certificate image behind them rather than the form's colour. Their locations then count
+        ' from img2's corner.
+        LblAcName2.Parent = img2
+        LblAcName2.BackColor = Color.Transparent
+        lblstage2.Parent = img2
+        lblstage2.BackColor = Color.Transparent
+        Label13.Parent = img2
+        Label13.BackColor = Color.Transparent
+        Label14.Parent = img2
+        Label14.BackColor = Color.Transparent
+        Call Load_Score_Database()
+    End Sub
+
+    Private Sub LBLBalWordsPerMin2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBLBalWordsPerMin2.Click
+
+    End Sub
+
+    Private Sub LBLBalWordsPerMin2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBLBalWordsPerMin2.TextChanged
+        ' Label14 repeats the bound value each time the binding updates it.
+        Label14.Text = LBLBalWordsPerMin2.Text
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Home.Visible = True
+        ' The form is hidden, not closed, so its loaded data remains.
+        Me.Visible = False
+    End Sub
+
+    Private Sub LblAcName2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblAcName2.Click
+
+    End Sub
+End Class

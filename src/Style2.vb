@@ -1,0 +1,206 @@
+Public Class Style2
+
+    Dim str As String
+    Dim Nxt As Integer
+    Dim Litretno As Integer
+
+    Sub Load_Style2()
+        ' Pulls focus back to the input box every second.
+        TmrBesicTextFocus.Enabled = True
+        TmrBesicTextFocus.Interval = 1000
+    End Sub
+
+
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Application.Exit()
+    End Sub
+    Private Sub TmrBesicTextFocus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBesicTextFocus.Tick
+        txtBasictext.Focus()
+    End Sub
+
+    Private Sub Style2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        txtBasictext.Focus()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        txtBasictext.Enabled = False
+        TmrBesicTextFocus.Enabled = False
+        Button4.Visible = True
+        RichTextBox2.Text = ""
+        Nxt = 1
+        Select Case Litretno
+            ' Passages run 1 to 7, so going back from 1 wraps to 7.
+            Case Is < 2
+                Litretno = 7
+            Case Else
+                Litretno = Litretno - 1
+        End Select
+        Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"
+        rICHtARGET.LoadFile(path)
+        rICHtARGET.RightToLeft = Windows.Forms.RightToLeft.Yes
+        RichTextBox2.RightToLeft = Windows.Forms.RightToLeft.Yes
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        rICHtARGET.Enabled = True
+        RichTextBox2.Enabled = True
+        TmrBesicTextFocus.Enabled = True
+        txtBasictext.Enabled = True
+        str = rICHtARGET.Text
+        str = Mid(str, Nxt, 1)
+        rICHtARGET.Focus()
+        rICHtARGET.SelectionStart = Nxt - 1
+        rICHtARGET.SelectionLength = 1
+        rICHtARGET.SelectionFont = New Font("mB lATEEFI", 15, FontStyle.Underline)
+        Select Case rICHtARGET.SelectedText
+            Case " "
+                lblTarget.Text = "وٿي"
+            Case tXTrETURNKEY.Text
+                lblTarget.Text = "انٽر"
+            Case Else
+                lblTarget.Text = rICHtARGET.SelectedText
+        End Select
+        Button4.Visible = False
+       
+    End Sub
+
+    Private Sub txtBasictext_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBasictext.KeyUp
+       
+    End Sub
+
+    Private Sub txtBasictext_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBasictext.TextChanged
+
+        ' Clearing the input box below fires this handler again with empty text, so that second
+        ' call must stop here.
+        If txtBasictext.Text = "" Then
+            Exit Sub
+        End If
+
+        ' A match needs the input to equal the one character selected in the passage, so that
+        ' selection must always hold exactly the next character.
+        If txtBasictext.Text = rICHtARGET.SelectedText Then
+
+            Nxt = Nxt + 1
+            rICHtARGET.Focus()
+            rICHtARGET.SelectionStart = 0
+            ' Nxt is 1-based and has just moved past the matched character, so this selects every
+            ' character typed correctly so far. Example: after three matches Nxt is 4 and three
+            ' characters are copied.
+            rICHtARGET.SelectionLength = Nxt - 1
+            RichTextBox2.Text = rICHtARGET.SelectedText
+            RichTextBox2.Focus()
+            RichTextBox2.SelectionStart = Len(RichTextBox2.Text) - 1
+            RichTextBox2.SelectionLength = 1
+
+            lblWrongCross.Visible = False
+            lblWrongCross2.Visible = False
+            lblWrongLtr.Visible = False
+            ' The blink timer may have left the target hidden, so it is shown again before the
+            ' timer stops.
+            lblTarget.Visible = True
+            TmrBlnk.Enabled = False
+
+
+        Else
+            Select Case txtBasictext.Text
+                Case " "
+                    lblWrongLtr.Text = "وٿي"
+                Case tXTrETURNKEY.Text
+                    lblWrongLtr.Text = "انٽر"
+                Case Else
+                    lblWrongLtr.Text = txtBasictext.Text
+            End Select
+            lblWrongCross.Visible = True
+            lblWrongCross2.Visible = True
+            lblWrongLtr.Visible = True
+            TmrBlnk.Enabled = True
+
+        End If
+
+        str = rICHtARGET.Text
+        str = Mid(str, Nxt, 1)
+        rICHtARGET.Focus()
+        ' Nxt is 1-based (as Mid uses) while SelectionStart is 0-based, hence the minus one.
+        rICHtARGET.SelectionStart = Nxt - 1
+        rICHtARGET.SelectionLength = 1
+        rICHtARGET.SelectionFont = New Font("mB lATEEFI", 15, FontStyle.Underline)
+
+
+        txtBasictext.Focus()
+        ' Emptying the box readies it for the next key and re-enters this handler, which exits at
+        ' the empty check.
+        txtBasictext.Text = ""
+
+        Select Case rICHtARGET.SelectedText
+            Case " "
+                lblTarget.Text = "وٿي"
+            Case tXTrETURNKEY.Text
+                lblTarget.Text = "انٽر"
+            Case Else
+                lblTarget.Text = rICHtARGET.SelectedText
+        End Select
+
+
+        Dim i As Integer
+        i = Len(RichTextBox2.Text)
+        ' The passage is done once the copied text is as long as the whole passage.
+        If i >= Len(rICHtARGET.Text) Then
+            MsgBox("You have worked")
+            TmrBesicTextFocus.Enabled = False
+            Label2.Visible = True
+            
+            Exit Sub
+        End If
+
+    End Sub
+    
+    Private Sub TmrBlnk_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBlnk.Tick
+        If lblTarget.Visible = True Then
+            lblTarget.Visible = False
+        Else
+            lblTarget.Visible = True
+        End If
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        txtBasictext.Enabled = False
+        TmrBesicTextFocus.Enabled = False
+        Button4.Visible = True
+        RichTextBox2.Text = ""
+        Nxt = 1
+        Select Case Litretno
+            ' Going forward from 7 wraps to 1.
+            Case Is > 6
+                Litretno = 1
+            Case Else
+                Litretno = Litretno + 1
+        End Select
+        Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"
+        rICHtARGET.LoadFile(path)
+        rICHtARGET.RightToLeft = Windows.Forms.RightToLeft.Yes
+        RichTextBox2.RightToLeft = Windows.Forms.RightToLeft.Yes
+    End Sub
+
+    Private Sub Style2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Holds a line break so the Enter key can be named in the target and wrong-key labels.
+        tXTrETURNKEY.Text = ControlChars.CrLf
+        Litretno = 1
+        ' Passages are read from litrature1.rtf to litrature7.rtf in the startup folder.
+        Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"
+        rICHtARGET.LoadFile(path)
+        
+        rICHtARGET.RightToLeft = Windows.Forms.RightToLeft.Yes
+        RichTextBox2.RightToLeft = Windows.Forms.RightToLeft.Yes
+        Nxt = 1
+
+        txtBasictext.Focus()
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Home.Visible = True
+        Me.Dispose()
+    End Sub
+
+End Class
