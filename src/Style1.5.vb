@@ -123,7 +123,11 @@ Partial Public Class Style1
         Try
             Dim bindMgr As BindingManagerBase = Me.BindingContext(ScoreDt)
             ' Pushes pending edits from the bound labels into the row before Update sends them to
-            ' the database.
+            ' the database. Each binding is written first: Mono's EndCurrentEdit alone leaves the
+            ' row unchanged.
+            For Each b As Binding In bindMgr.Bindings
+                b.WriteValue()
+            Next
             bindMgr.EndCurrentEdit()
             ScoreDa.Update(ScoreDs, "ScoreDatabase")
             ScoreDs.AcceptChanges()
