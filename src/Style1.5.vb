@@ -179,18 +179,22 @@ Partial Public Class Style1
         tmpWrS = tmpWrS + Errstrks
         tmpSrS = tmpSrS + ErrStrks2
 
+        ' With no time or no strokes yet, the stored rates stay as they are: 0 / 0 is NaN, which
+        ' the database keeps as an empty value that cannot be read back as a number.
+        If tmpTotalTime > 0 Then
         tmpLP = tmpTtlStroke / tmpTotalTime
         tmpLS = tmpTtlStroke / tmpTotalTime * 60
         tmpLB = tmpSrS / tmpTotalTime * 60
         ' A word counts as five strokes. 300 strokes in 60 s give 60 words per minute.
         tmpWP = tmpTtlStroke / 5 / tmpTotalTime * 60
         tmpWB = tmpSrS / 5 / tmpTotalTime * 60
+        End If
 
         lblTotalTime2.Text = tmpTotalTime
         LBLTotalStroke2.Text = tmpTtlStroke
         LBLWrongStroke2.Text = tmpWrS
         LBLRightStroke2.Text = tmpSrS
-        LBLAccuracy2.Text = tmpSrS / tmpTtlStroke * 100
+        If tmpTtlStroke > 0 Then LBLAccuracy2.Text = tmpSrS / tmpTtlStroke * 100
         LBLLtrsPerSec2.Text = tmpLP
         LBLLtrsPerMin2.Text = tmpLS
         LBLBalLtrsPerMin2.Text = tmpLB
