@@ -34,6 +34,12 @@ Public MustInherit Class FormTest
         Return Forms.Home
     End Function
 
+    ''' <summary>Signs a user in and opens the lessons from Home.</summary>
+    Protected Shared Function OpenLessons(ByVal name As String) As Style1
+        SignIn(name).Button1.PerformClick()
+        Return Forms.Style1
+    End Function
+
     ''' <summary>Types text into a box: the text changes, then the key comes up.</summary>
     Protected Shared Sub Type(ByVal box As Control, ByVal text As String, Optional ByVal key As Keys = Keys.A)
         box.Text = text

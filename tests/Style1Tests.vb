@@ -2,12 +2,6 @@
 Public Class Style1Tests
     Inherits FormTest
 
-    ''' <summary>Signs a new user in and opens the lessons from Home.</summary>
-    Private Function OpenLessons(ByVal name As String) As Style1
-        SignIn(name).Button1.PerformClick()
-        Return Forms.Style1
-    End Function
-
     <Test>
     Public Sub OpensTheUsersExerciseAtItsFirstTarget()
         Dim f As Style1 = OpenLessons(NewName())
