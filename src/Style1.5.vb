@@ -182,12 +182,12 @@ Partial Public Class Style1
         ' With no time or no strokes yet, the stored rates stay as they are: 0 / 0 is NaN, which
         ' the database keeps as an empty value that cannot be read back as a number.
         If tmpTotalTime > 0 Then
-        tmpLP = tmpTtlStroke / tmpTotalTime
-        tmpLS = tmpTtlStroke / tmpTotalTime * 60
-        tmpLB = tmpSrS / tmpTotalTime * 60
-        ' A word counts as five strokes. 300 strokes in 60 s give 60 words per minute.
-        tmpWP = tmpTtlStroke / 5 / tmpTotalTime * 60
-        tmpWB = tmpSrS / 5 / tmpTotalTime * 60
+            tmpLP = tmpTtlStroke / tmpTotalTime
+            tmpLS = tmpTtlStroke / tmpTotalTime * 60
+            tmpLB = tmpSrS / tmpTotalTime * 60
+            ' A word counts as five strokes. 300 strokes in 60 s give 60 words per minute.
+            tmpWP = tmpTtlStroke / 5 / tmpTotalTime * 60
+            tmpWB = tmpSrS / 5 / tmpTotalTime * 60
         End If
 
         lblTotalTime2.Text = tmpTotalTime
