@@ -45,7 +45,8 @@ Public Class Home
         AboutBox1.ShowDialog()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    ' Closing Home with its close box ends the program, as the exit button does.
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click, Me.FormClosed
         Application.Exit()
     End Sub
 End Class

@@ -13,6 +13,9 @@ Public MustInherit Class FormTest
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        ' Takes off any quit message left by Application.Exit, which would end the next test's
+        ' message boxes at once.
+        Application.DoEvents()
     End Sub
 
     Friend Shared ReadOnly Property Forms As SindhiTypingTutor.My.MyProject.MyForms

@@ -85,4 +85,44 @@ Public Class Style1Tests
         f.Button5.PerformClick()
         Assert.AreEqual("Exercise1_1", ScoreRow(name)("Stage"))
     End Sub
+
+    <Test>
+    Public Sub ExitSavesTheSessionAndEndsTheProgram()
+        Dim name As String = NewName()
+        Dim f As Style1 = OpenLessons(name)
+        Type(f.txtBasicText, Left(f.RichTarget.Text, 1))
+        Type(f.txtBasicText, "ڪ")
+        Tick(f.tmrSpeed)
+
+        f.Button1.PerformClick()
+        Dim row As DataRow = ScoreRow(name)
+        Assert.AreEqual({2, 1, 1, 1}, {row("TotalStroke"), row("RightStroke"), row("WrongStroke"), row("TotalTime")})
+        Assert.AreEqual(0, Application.OpenForms.Count)
+    End Sub
+
+    <Test>
+    Public Sub The295thSecondEndsTheSessionAndSavesIt()
+        Dim name As String = NewName()
+        Dim f As Style1 = OpenLessons(name)
+        Type(f.txtBasicText, "ڪ")
+        Dim boxes As Integer = 0
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal).ToList()
+                                        box.Close()
+                                        boxes += 1
+                                    Next
+                                End Sub
+        closer.Start()
+        For i As Integer = 1 To 295
+            Tick(f.tmrSpeed)
+        Next
+        closer.Stop()
+
+        Assert.AreEqual(2, boxes)
+        Assert.IsFalse(f.txtBasicText.Enabled)
+        Assert.IsTrue(f.Label2.Visible)
+        Dim row As DataRow = ScoreRow(name)
+        Assert.AreEqual({1, 1, 295}, {row("TotalStroke"), row("WrongStroke"), row("TotalTime")})
+    End Sub
 End Class
