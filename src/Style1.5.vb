@@ -373,7 +373,8 @@ Partial Public Class Style1
 
         ProgressBar1.Value = ProgressBar1.Value + 1
         lblAllSeconds.Text = lblAllSeconds.Text + 1
-        ' The session ends after 295 ticks. Input is switched off and the score is saved.
+        ' The session ends after 295 ticks. Input is switched off and the score is saved; the
+        ' session is then cleared, as after next, so no later save adds it again.
         If ProgressBar1.Value >= 295 Then
             tmrSpeed.Enabled = False
             TmrRandom.Enabled = False
@@ -383,11 +384,12 @@ Partial Public Class Style1
             Load_Score_Database()
             Bind_ScoreDatabase()
             Call Finalaze_Score()
+            Call ClearOldScoreBoard()
             Label2.Visible = True
             txtBasicText.Focus()
             MsgBox("ok ")
             MsgBox("ok ")
-
+            Exit Sub
         End If
 
         secondZZ = secondZZ + 1

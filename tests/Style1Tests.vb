@@ -124,5 +124,10 @@ Public Class Style1Tests
         Assert.IsTrue(f.Label2.Visible)
         Dim row As DataRow = ScoreRow(name)
         Assert.AreEqual({1, 1, 295}, {row("TotalStroke"), row("WrongStroke"), row("TotalTime")})
+
+        ' Going on to the next exercise, as the message asks, does not save the session again.
+        f.Button5.PerformClick()
+        row = ScoreRow(name)
+        Assert.AreEqual({1, 295}, {row("TotalStroke"), row("TotalTime")})
     End Sub
 End Class
