@@ -34,7 +34,9 @@ Public Class Certificate
         ' used again.
         ScreenGraphics.ReleaseHdc(ScreenDC)
         FormGraphics.ReleaseHdc(FormDC)
-        FormImage.Save("c:\abc.bmp")
+        ScreenGraphics.Dispose()
+        FormGraphics.Dispose()
+        FormImage.Save(IO.Path.Combine(IO.Path.GetTempPath(), "abc.bmp"))
         Return FormImage
     End Function
 
@@ -43,7 +45,7 @@ Public Class Certificate
     Public Sub pd_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pd.PrintPage
         Dim printx As Integer = e.MarginBounds.X
         Dim printy As Integer = e.MarginBounds.Y
-        e.Graphics.DrawImage(img, printy, printx)
+        e.Graphics.DrawImage(img, printx, printy)
         e.HasMorePages = False
     End Sub
 

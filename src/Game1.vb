@@ -486,10 +486,10 @@ Public Class Game1
     End Sub
 
     ''' <summary>
-    ''' Field initialisers run at construction, before any tick, so RndTime is still 0 and the seed
-    ''' is fixed. Variety in letter picks comes from the moving upper bound RndTime passed to Next.
+    ''' Seeded from the clock when the form is built, so each game draws its own letters, from the
+    ''' rows below the moving upper bound RndTime passed to Next.
     ''' </summary>
-    Dim randObj As New Random(RndTime)
+    Dim randObj As New Random()
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Timers are stopped before Dispose so no tick runs against disposed controls.

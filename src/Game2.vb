@@ -25,7 +25,7 @@ Public Class Game2
     Dim Sttrr As String
     Dim rndLtr As Integer
     Dim RndTime As Integer
-    Dim randObj As New Random(RndTime)
+    Dim randObj As New Random()
     Dim pth As String
    
     Private Sub Game3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -280,13 +280,14 @@ Public Class Game2
                 If Rich10.Top < 175 Then
                     Rich10.Top = Rich10.Top + 25
                 Else
-                    ' The tenth miss ends the round: the row is not advanced, both timers stop and
-                    ' the round-over box is shown.
+                    ' The tenth miss ends the round: the row is not advanced, both timers stop,
+                    ' input is switched off and the round-over box is shown.
                     Rich10.ForeColor = Color.Gray
                     RichNo = RichNo + 1
                    
                     lblscore.Text = lblscore.Text - 10
                     TextBox2.Visible = True
+                    TxtBasicText.Enabled = False
                     TmrFlow.Enabled = False
                     TmrSpeed.Enabled = False
                     str = TxtFullTarget.Text
@@ -371,10 +372,10 @@ Public Class Game2
     Private Sub TmrSpeed_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrSpeed.Tick
         lblspeed.Text = lblspeed.Text + 1
         Label12.Text = TmrFlow.Interval
-        ' Every 15 one-second ticks the fall speeds up by 25 ms. From 350 ms with no misses, it
-        ' reaches 250 ms after 60 s.
+        ' Every 15 one-second ticks the fall speeds up by 25 ms, down to 25 ms, so the interval
+        ' stays positive. From 350 ms with no misses, it reaches 250 ms after 60 s.
         If lblspeed.Text >= 15 Then
-            TmrFlow.Interval = TmrFlow.Interval - 25
+            If TmrFlow.Interval > 25 Then TmrFlow.Interval = TmrFlow.Interval - 25
             lblspeed.Text = 0
         End If
     End Sub

@@ -119,7 +119,7 @@ Partial Public Class Style1
                 Case "ءِ" : Pic3_2.Visible = True : PicShift1_2.Visible = True
                 Case "ءَ" : Pic4_2.Visible = True : PicShift1_2.Visible = True
                 Case "ءُ" : Pic5_2.Visible = True : PicShift1_2.Visible = True
-                Case "ءٌ" : Pic6_2.Visible = True : PicShift1_2.Visible = True
+                Case "ءٌ" : Pic6_2.Visible = True : PicShift2_2.Visible = True
                 Case "۽" : Pic7_2.Visible = True : PicShift2_2.Visible = True
                 Case "*" : Pic8_2.Visible = True : PicShift2_2.Visible = True
                 Case ")" : Pic9_2.Visible = True : PicShift2_2.Visible = True

@@ -351,7 +351,7 @@ Partial Public Class Style1
                 Finger_L_Pnt()
             Case "ءٌ"
                 Pic6_1.Visible = True
-                PicShift1_1.Visible = True
+                PicShift2_1.Visible = True
                 Finger_R_Pnt()
                 'Shift 2 Keys from here 
             Case "۽"

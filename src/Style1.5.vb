@@ -392,8 +392,8 @@ Partial Public Class Style1
             Exit Sub
         End If
 
-        secondZZ = secondZZ + 1
         lblSeconds.Text = secondZZ
+        secondZZ = secondZZ + 1
         lblSeconds.Text = lblSeconds.Text + 1
         If lblSeconds.Text >= 60 Then
             lblMinuts.Text = lblMinuts.Text + 1
@@ -524,6 +524,8 @@ Partial Public Class Style1
     End Sub
     Public Sub LoadEx1_form()
         Nxt = 1
+        RecNo = 0
+        lblRecNo.Text = 0
         txtBasicText.Enabled = True
         Load_Style1()
         UnLoad_Tools()

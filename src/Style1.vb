@@ -93,11 +93,9 @@ Partial Public Class Style1
     Dim RndTime As Integer
     Dim secondZZ As Integer
     ''' <summary>
-    ''' This seed is read when the form object is built. Field initializers run before the
-    ''' constructor body, so RndTime is still 0 at this point, and later changes to RndTime do not
-    ''' reseed randObj.
+    ''' Seeded from the clock when the form object is built, so each form draws its own sequence.
     ''' </summary>
-    Dim randObj As New Random(RndTime)
+    Dim randObj As New Random()
     ''' <summary>
     ''' These counters are Integer, which caps each one at 2,147,483,647 keystrokes. Any rate worked
     ''' out from them must guard against a zero total or zero elapsed time before dividing.

@@ -183,8 +183,9 @@ Public Class Style2
     End Sub
 
     Private Sub Style2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Holds a line break so the Enter key can be named in the target and wrong-key labels.
-        tXTrETURNKEY.Text = ControlChars.CrLf
+        ' Holds a line break, the single character rich text keeps for one, so the Enter key can be
+        ' named in the target and wrong-key labels.
+        tXTrETURNKEY.Text = ControlChars.Lf
         Litretno = 1
         ' Passages are read from litrature1.rtf to litrature7.rtf in the startup folder.
         Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"

@@ -45,6 +45,26 @@ Public Class GameTests
     End Sub
 
     <Test>
+    Public Sub EachLetterGameDrawsItsOwnLetters()
+        Dim drawn As New List(Of String)
+        For game As Integer = 1 To 2
+            Dim f As Game1 = OpenLetterGame()
+            For i As Integer = 1 To 6
+                Tick(f.tmrRandom)
+            Next
+            Dim letters As String = ""
+            While CDbl(f.lblMiss.Text) < 20
+                Dim missed As String = f.lblMiss.Text
+                Tick(f.tmrslow)
+                If f.lblMiss.Text <> missed Then letters &= f.lblLetter.Text
+            End While
+            drawn.Add(letters)
+            CloseForms()
+        Next
+        Assert.AreNotEqual(drawn(0), drawn(1))
+    End Sub
+
+    <Test>
     Public Sub WordGameScoresAWholeWordAndChargesAWrongKey()
         Dim f As Game2 = OpenWordGame()
         Dim words As DataTable = Query("Select Words from Exercise1_2 order By LtrID")
@@ -77,5 +97,19 @@ Public Class GameTests
         Assert.AreNotEqual(first, f.Rich2.Text)
         Assert.AreEqual(f.TxtFullTarget.Text, f.Rich2.Text)
         Assert.AreEqual(first, f.Rich1.Text)
+    End Sub
+
+    <Test>
+    Public Sub WordGameSpeedsUpEveryFifteenSecondsDownTo25Milliseconds()
+        Dim f As Game2 = OpenWordGame()
+        For i As Integer = 1 To 15
+            Tick(f.TmrSpeed)
+        Next
+        Assert.AreEqual(325, f.TmrFlow.Interval)
+        ' Fourteen more speed-ups would take it to 0 and below.
+        For i As Integer = 1 To 15 * 14
+            Tick(f.TmrSpeed)
+        Next
+        Assert.AreEqual(25, f.TmrFlow.Interval)
     End Sub
 End Class

@@ -54,7 +54,14 @@ Public Class ScoreTests
         Dim pdfs As New IO.DirectoryInfo(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"))
         Dim before As Integer = If(pdfs.Exists, pdfs.GetFiles("*.pdf").Length, 0)
         SignIn(NewName()).Button6.PerformClick()
-        Forms.Certificate.pd2.PerformClick()
+        ' Printed from a folder that cannot be written to.
+        Dim folder As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = "/proc"
+        Try
+            Forms.Certificate.pd2.PerformClick()
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
         For i As Integer = 1 To 60
             pdfs.Refresh()
             If pdfs.Exists AndAlso pdfs.GetFiles("*.pdf").Length > before Then Exit For

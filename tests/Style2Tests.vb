@@ -25,6 +25,9 @@ Public Class Style2Tests
         Assert.AreEqual("ڪ", f.lblWrongLtr.Text)
         Assert.IsTrue(f.TmrBlnk.Enabled)
         Assert.AreEqual(Left(passage, 1), f.RichTextBox2.Text)
+        ' Enter, the single line break rich text keeps, is named.
+        f.txtBasictext.Text = vbLf
+        Assert.AreEqual("انٽر", f.lblWrongLtr.Text)
 
         ' A space is named in the target.
         For Each c As Char In Mid(passage, 2, passage.IndexOf(" "c) - 1)
