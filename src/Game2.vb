@@ -280,14 +280,13 @@ Public Class Game2
                 If Rich10.Top < 175 Then
                     Rich10.Top = Rich10.Top + 25
                 Else
-                    ' The tenth miss ends the round: the row is not advanced, both timers stop,
-                    ' input is switched off and the round-over box is shown.
+                    ' The tenth miss ends the round: the row is not advanced, both timers stop and
+                    ' the round-over box is shown.
                     Rich10.ForeColor = Color.Gray
                     RichNo = RichNo + 1
                    
                     lblscore.Text = lblscore.Text - 10
                     TextBox2.Visible = True
-                    TxtBasicText.Enabled = False
                     TmrFlow.Enabled = False
                     TmrSpeed.Enabled = False
                     str = TxtFullTarget.Text
@@ -314,6 +313,8 @@ Public Class Game2
 
     End Sub
     Private Sub TxtBasicText_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtBasicText.KeyUp
+        ' Once the round-over box is shown, keys no longer count.
+        If TextBox2.Visible Then Exit Sub
         str = TxtFullTarget.Text
         str = Mid(str, nxt, 1)
         lblTarget.Text = str
