@@ -26,7 +26,7 @@ Partial Class ScoreBoard
         Me.lblStage = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
-        Me.LBLaCid2 = New System.Windows.Forms.Label()
+        Me.LblAcId2 = New System.Windows.Forms.Label()
         Me.lblTotalTime2 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
@@ -97,15 +97,15 @@ Partial Class ScoreBoard
         Me.Label15.TabIndex = 667
         Me.Label15.Text = "ڪل وقت"
         '
-        'LBLaCid2
+        'LblAcId2
         '
-        Me.LBLaCid2.AutoSize = True
-        Me.LBLaCid2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.LBLaCid2.Location = New System.Drawing.Point(818, 75)
-        Me.LBLaCid2.Name = "LBLaCid2"
-        Me.LBLaCid2.Size = New System.Drawing.Size(29, 30)
-        Me.LBLaCid2.TabIndex = 665
-        Me.LBLaCid2.Text = "00"
+        Me.LblAcId2.AutoSize = True
+        Me.LblAcId2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.LblAcId2.Location = New System.Drawing.Point(818, 75)
+        Me.LblAcId2.Name = "LblAcId2"
+        Me.LblAcId2.Size = New System.Drawing.Size(29, 30)
+        Me.LblAcId2.TabIndex = 665
+        Me.LblAcId2.Text = "00"
         '
         'lblTotalTime2
         '
@@ -373,7 +373,7 @@ Partial Class ScoreBoard
         Me.Controls.Add(Me.lblStage)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label15)
-        Me.Controls.Add(Me.LBLaCid2)
+        Me.Controls.Add(Me.LblAcId2)
         Me.Controls.Add(Me.lblTotalTime2)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Label11)
@@ -410,7 +410,7 @@ Partial Class ScoreBoard
     Friend WithEvents lblStage As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents LBLaCid2 As System.Windows.Forms.Label
+    Friend WithEvents LblAcId2 As System.Windows.Forms.Label
     Friend WithEvents lblTotalTime2 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label

@@ -27,8 +27,8 @@ Public Class ScoreBoard
         ' Clearing first lets this run again, since a second Text binding on one label throws.
         lblStage.DataBindings.Clear()
         lblStage.DataBindings.Add("text", ScoreDt, "stage")
-        LBLaCid2.DataBindings.Clear()
-        LBLaCid2.DataBindings.Add("text", ScoreDt, "acid")
+        LblAcId2.DataBindings.Clear()
+        LblAcId2.DataBindings.Add("text", ScoreDt, "acid")
         LblAcName2.DataBindings.Clear()
         LblAcName2.DataBindings.Add("text", ScoreDt, "acnAME")
         lblTotalTime2.DataBindings.Clear()

@@ -12,14 +12,14 @@ Partial Class Style1
         Me.lblAllSeconds = New System.Windows.Forms.Label
         Me.lblSeconds = New System.Windows.Forms.Label
         Me.lblHrs = New System.Windows.Forms.Label
-        Me.lblMinuts = New System.Windows.Forms.Label
+        Me.lblMinutes = New System.Windows.Forms.Label
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar
         Me.lblScrWrdsMin = New System.Windows.Forms.Label
         Me.lblTtlWrdsMin = New System.Windows.Forms.Label
         Me.lblScrLtrsMin = New System.Windows.Forms.Label
-        Me.lblttlLtrsSec = New System.Windows.Forms.Label
-        Me.lbLTtlLtrsMin = New System.Windows.Forms.Label
-        Me.lblAcuracy = New System.Windows.Forms.Label
+        Me.lblTtlLtrsSec = New System.Windows.Forms.Label
+        Me.lblTtlLtrsMin = New System.Windows.Forms.Label
+        Me.lblAccuracy = New System.Windows.Forms.Label
         Me.lblRghtStrks = New System.Windows.Forms.Label
         Me.lblWrngStrks = New System.Windows.Forms.Label
         Me.lblTtlStrks = New System.Windows.Forms.Label
@@ -37,7 +37,7 @@ Partial Class Style1
         Me.Label3 = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.txtBasicText = New System.Windows.Forms.TextBox
-        Me.TmrBesicTextFocus = New System.Windows.Forms.Timer(Me.components)
+        Me.TmrBasicTextFocus = New System.Windows.Forms.Timer(Me.components)
         Me.tmrSpeed = New System.Windows.Forms.Timer(Me.components)
         Me.TmrRandom = New System.Windows.Forms.Timer(Me.components)
         Me.Button3 = New System.Windows.Forms.Button
@@ -68,7 +68,7 @@ Partial Class Style1
         Me.LBLWrongStroke2 = New System.Windows.Forms.Label
         Me.LBLTotalStroke2 = New System.Windows.Forms.Label
         Me.LblStage2 = New System.Windows.Forms.Label
-        Me.LBLaCid2 = New System.Windows.Forms.Label
+        Me.LblAcId2 = New System.Windows.Forms.Label
         Me.LblAcName2 = New System.Windows.Forms.Label
         Me.Button2 = New System.Windows.Forms.Button
         Me.lblTarget = New System.Windows.Forms.Label
@@ -95,7 +95,7 @@ Partial Class Style1
         Me.Pic9_1 = New System.Windows.Forms.PictureBox
         Me.PicPay1 = New System.Windows.Forms.PictureBox
         Me.PicKhay1 = New System.Windows.Forms.PictureBox
-        Me.PicCamma1 = New System.Windows.Forms.PictureBox
+        Me.PicComma1 = New System.Windows.Forms.PictureBox
         Me.Pic8_1 = New System.Windows.Forms.PictureBox
         Me.PicWao1 = New System.Windows.Forms.PictureBox
         Me.PicLaam1 = New System.Windows.Forms.PictureBox
@@ -112,7 +112,7 @@ Partial Class Style1
         Me.Picthay1 = New System.Windows.Forms.PictureBox
         Me.PicHay1 = New System.Windows.Forms.PictureBox
         Me.Pic4_1 = New System.Windows.Forms.PictureBox
-        Me.PIctay1 = New System.Windows.Forms.PictureBox
+        Me.PicTay1 = New System.Windows.Forms.PictureBox
         Me.PicGaaf1 = New System.Windows.Forms.PictureBox
         Me.PicTway1 = New System.Windows.Forms.PictureBox
         Me.Pic3_1 = New System.Windows.Forms.PictureBox
@@ -120,14 +120,14 @@ Partial Class Style1
         Me.PicFay1 = New System.Windows.Forms.PictureBox
         Me.PicKKhay1 = New System.Windows.Forms.PictureBox
         Me.Pic2_1 = New System.Windows.Forms.PictureBox
-        Me.PIcYe1 = New System.Windows.Forms.PictureBox
+        Me.PicYe1 = New System.Windows.Forms.PictureBox
         Me.PicDaal1 = New System.Windows.Forms.PictureBox
-        Me.PIcAlt2_1 = New System.Windows.Forms.PictureBox
-        Me.PIcAlT1_1 = New System.Windows.Forms.PictureBox
+        Me.PicAlt2_1 = New System.Windows.Forms.PictureBox
+        Me.PicAlt1_1 = New System.Windows.Forms.PictureBox
         Me.PicZay1 = New System.Windows.Forms.PictureBox
         Me.pic1_1 = New System.Windows.Forms.PictureBox
         Me.PicSwad1 = New System.Windows.Forms.PictureBox
-        Me.PIcSeen1 = New System.Windows.Forms.PictureBox
+        Me.PicSeen1 = New System.Windows.Forms.PictureBox
         Me.PicApstr1 = New System.Windows.Forms.PictureBox
         Me.picQaf1 = New System.Windows.Forms.PictureBox
         Me.PicAlif1 = New System.Windows.Forms.PictureBox
@@ -148,7 +148,7 @@ Partial Class Style1
         Me.Pic9_2 = New System.Windows.Forms.PictureBox
         Me.PicPay2 = New System.Windows.Forms.PictureBox
         Me.PicKhay2 = New System.Windows.Forms.PictureBox
-        Me.PicCamma2 = New System.Windows.Forms.PictureBox
+        Me.PicComma2 = New System.Windows.Forms.PictureBox
         Me.Pic8_2 = New System.Windows.Forms.PictureBox
         Me.PicWao2 = New System.Windows.Forms.PictureBox
         Me.PicLaam2 = New System.Windows.Forms.PictureBox
@@ -165,7 +165,7 @@ Partial Class Style1
         Me.Picthay2 = New System.Windows.Forms.PictureBox
         Me.PicHay2 = New System.Windows.Forms.PictureBox
         Me.Pic4_2 = New System.Windows.Forms.PictureBox
-        Me.PIctay2 = New System.Windows.Forms.PictureBox
+        Me.PicTay2 = New System.Windows.Forms.PictureBox
         Me.PicGaaf2 = New System.Windows.Forms.PictureBox
         Me.PicTway2 = New System.Windows.Forms.PictureBox
         Me.Pic3_2 = New System.Windows.Forms.PictureBox
@@ -173,14 +173,14 @@ Partial Class Style1
         Me.PicFay2 = New System.Windows.Forms.PictureBox
         Me.PicKKhay2 = New System.Windows.Forms.PictureBox
         Me.Pic2_2 = New System.Windows.Forms.PictureBox
-        Me.PIcYe2 = New System.Windows.Forms.PictureBox
+        Me.PicYe2 = New System.Windows.Forms.PictureBox
         Me.PicDaal2 = New System.Windows.Forms.PictureBox
-        Me.PIcAlt2_2 = New System.Windows.Forms.PictureBox
-        Me.PIcAlT1_2 = New System.Windows.Forms.PictureBox
+        Me.PicAlt2_2 = New System.Windows.Forms.PictureBox
+        Me.PicAlt1_2 = New System.Windows.Forms.PictureBox
         Me.PicZay2 = New System.Windows.Forms.PictureBox
         Me.pic1_2 = New System.Windows.Forms.PictureBox
         Me.PicSwad2 = New System.Windows.Forms.PictureBox
-        Me.PIcSeen2 = New System.Windows.Forms.PictureBox
+        Me.PicSeen2 = New System.Windows.Forms.PictureBox
         Me.PicApstr2 = New System.Windows.Forms.PictureBox
         Me.picQaf2 = New System.Windows.Forms.PictureBox
         Me.PicAlif2 = New System.Windows.Forms.PictureBox
@@ -214,7 +214,7 @@ Partial Class Style1
         CType(Me.Pic9_1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicPay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicKhay1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PicCamma1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicComma1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic8_1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicWao1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicLaam1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -231,7 +231,7 @@ Partial Class Style1
         CType(Me.Picthay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicHay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic4_1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIctay1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicTay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicGaaf1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicTway1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic3_1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -239,14 +239,14 @@ Partial Class Style1
         CType(Me.PicFay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicKKhay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic2_1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcYe1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicYe1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicDaal1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcAlt2_1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcAlT1_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicAlt2_1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicAlt1_1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicZay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pic1_1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicSwad1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcSeen1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSeen1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicApstr1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picQaf1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicAlif1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -267,7 +267,7 @@ Partial Class Style1
         CType(Me.Pic9_2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicPay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicKhay2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PicCamma2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicComma2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic8_2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicWao2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicLaam2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -284,7 +284,7 @@ Partial Class Style1
         CType(Me.Picthay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicHay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic4_2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIctay2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicTay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicGaaf2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicTway2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic3_2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -292,14 +292,14 @@ Partial Class Style1
         CType(Me.PicFay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicKKhay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pic2_2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcYe2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicYe2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicDaal2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcAlt2_2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcAlT1_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicAlt2_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicAlt1_2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicZay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pic1_2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicSwad2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PIcSeen2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSeen2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicApstr2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picQaf2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicAlif2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -361,16 +361,16 @@ Partial Class Style1
         Me.lblHrs.TabIndex = 284
         Me.lblHrs.Text = "00"
         '
-        'lblMinuts
+        'lblMinutes
         '
-        Me.lblMinuts.AutoSize = True
-        Me.lblMinuts.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.lblMinuts.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.lblMinuts.Location = New System.Drawing.Point(854, 302)
-        Me.lblMinuts.Name = "lblMinuts"
-        Me.lblMinuts.Size = New System.Drawing.Size(29, 30)
-        Me.lblMinuts.TabIndex = 283
-        Me.lblMinuts.Text = "00"
+        Me.lblMinutes.AutoSize = True
+        Me.lblMinutes.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lblMinutes.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.lblMinutes.Location = New System.Drawing.Point(854, 302)
+        Me.lblMinutes.Name = "lblMinutes"
+        Me.lblMinutes.Size = New System.Drawing.Size(29, 30)
+        Me.lblMinutes.TabIndex = 283
+        Me.lblMinutes.Text = "00"
         '
         'ProgressBar1
         '
@@ -412,35 +412,35 @@ Partial Class Style1
         Me.lblScrLtrsMin.TabIndex = 269
         Me.lblScrLtrsMin.Text = "00"
         '
-        'lblttlLtrsSec
+        'lblTtlLtrsSec
         '
-        Me.lblttlLtrsSec.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.lblttlLtrsSec.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.lblttlLtrsSec.Location = New System.Drawing.Point(811, 517)
-        Me.lblttlLtrsSec.Name = "lblttlLtrsSec"
-        Me.lblttlLtrsSec.Size = New System.Drawing.Size(43, 24)
-        Me.lblttlLtrsSec.TabIndex = 270
-        Me.lblttlLtrsSec.Text = "00"
+        Me.lblTtlLtrsSec.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lblTtlLtrsSec.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.lblTtlLtrsSec.Location = New System.Drawing.Point(811, 517)
+        Me.lblTtlLtrsSec.Name = "lblTtlLtrsSec"
+        Me.lblTtlLtrsSec.Size = New System.Drawing.Size(43, 24)
+        Me.lblTtlLtrsSec.TabIndex = 270
+        Me.lblTtlLtrsSec.Text = "00"
         '
-        'lbLTtlLtrsMin
+        'lblTtlLtrsMin
         '
-        Me.lbLTtlLtrsMin.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.lbLTtlLtrsMin.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.lbLTtlLtrsMin.Location = New System.Drawing.Point(811, 559)
-        Me.lbLTtlLtrsMin.Name = "lbLTtlLtrsMin"
-        Me.lbLTtlLtrsMin.Size = New System.Drawing.Size(43, 24)
-        Me.lbLTtlLtrsMin.TabIndex = 273
-        Me.lbLTtlLtrsMin.Text = "00"
+        Me.lblTtlLtrsMin.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lblTtlLtrsMin.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.lblTtlLtrsMin.Location = New System.Drawing.Point(811, 559)
+        Me.lblTtlLtrsMin.Name = "lblTtlLtrsMin"
+        Me.lblTtlLtrsMin.Size = New System.Drawing.Size(43, 24)
+        Me.lblTtlLtrsMin.TabIndex = 273
+        Me.lblTtlLtrsMin.Text = "00"
         '
-        'lblAcuracy
+        'lblAccuracy
         '
-        Me.lblAcuracy.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.lblAcuracy.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.lblAcuracy.Location = New System.Drawing.Point(811, 475)
-        Me.lblAcuracy.Name = "lblAcuracy"
-        Me.lblAcuracy.Size = New System.Drawing.Size(43, 24)
-        Me.lblAcuracy.TabIndex = 276
-        Me.lblAcuracy.Text = "00"
+        Me.lblAccuracy.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lblAccuracy.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.lblAccuracy.Location = New System.Drawing.Point(811, 475)
+        Me.lblAccuracy.Name = "lblAccuracy"
+        Me.lblAccuracy.Size = New System.Drawing.Size(43, 24)
+        Me.lblAccuracy.TabIndex = 276
+        Me.lblAccuracy.Text = "00"
         '
         'lblRghtStrks
         '
@@ -941,16 +941,16 @@ Partial Class Style1
         Me.LblStage2.TabIndex = 636
         Me.LblStage2.Text = "00"
         '
-        'LBLaCid2
+        'LblAcId2
         '
-        Me.LBLaCid2.AutoSize = True
-        Me.LBLaCid2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.LBLaCid2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.LBLaCid2.Location = New System.Drawing.Point(849, 9)
-        Me.LBLaCid2.Name = "LBLaCid2"
-        Me.LBLaCid2.Size = New System.Drawing.Size(29, 30)
-        Me.LBLaCid2.TabIndex = 637
-        Me.LBLaCid2.Text = "00"
+        Me.LblAcId2.AutoSize = True
+        Me.LblAcId2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.LblAcId2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.LblAcId2.Location = New System.Drawing.Point(849, 9)
+        Me.LblAcId2.Name = "LblAcId2"
+        Me.LblAcId2.Size = New System.Drawing.Size(29, 30)
+        Me.LblAcId2.TabIndex = 637
+        Me.LblAcId2.Text = "00"
         '
         'LblAcName2
         '
@@ -1217,15 +1217,15 @@ Partial Class Style1
         Me.PicKhay1.TabIndex = 150
         Me.PicKhay1.TabStop = False
         '
-        'PicCamma1
+        'PicComma1
         '
-        Me.PicCamma1.Image = My.Resources.Resources.camma_1
-        Me.PicCamma1.Location = New System.Drawing.Point(411, 372)
-        Me.PicCamma1.Name = "PicCamma1"
-        Me.PicCamma1.Size = New System.Drawing.Size(42, 49)
-        Me.PicCamma1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PicCamma1.TabIndex = 157
-        Me.PicCamma1.TabStop = False
+        Me.PicComma1.Image = My.Resources.Resources.camma_1
+        Me.PicComma1.Location = New System.Drawing.Point(411, 372)
+        Me.PicComma1.Name = "PicComma1"
+        Me.PicComma1.Size = New System.Drawing.Size(42, 49)
+        Me.PicComma1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicComma1.TabIndex = 157
+        Me.PicComma1.TabStop = False
         '
         'Pic8_1
         '
@@ -1387,15 +1387,15 @@ Partial Class Style1
         Me.Pic4_1.TabIndex = 173
         Me.Pic4_1.TabStop = False
         '
-        'PIctay1
+        'PicTay1
         '
-        Me.PIctay1.Image = My.Resources.Resources.t_1
-        Me.PIctay1.Location = New System.Drawing.Point(244, 273)
-        Me.PIctay1.Name = "PIctay1"
-        Me.PIctay1.Size = New System.Drawing.Size(42, 49)
-        Me.PIctay1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIctay1.TabIndex = 174
-        Me.PIctay1.TabStop = False
+        Me.PicTay1.Image = My.Resources.Resources.t_1
+        Me.PicTay1.Location = New System.Drawing.Point(244, 273)
+        Me.PicTay1.Name = "PicTay1"
+        Me.PicTay1.Size = New System.Drawing.Size(42, 49)
+        Me.PicTay1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicTay1.TabIndex = 174
+        Me.PicTay1.TabStop = False
         '
         'PicGaaf1
         '
@@ -1467,15 +1467,15 @@ Partial Class Style1
         Me.Pic2_1.TabIndex = 175
         Me.Pic2_1.TabStop = False
         '
-        'PIcYe1
+        'PicYe1
         '
-        Me.PIcYe1.Image = My.Resources.Resources.e_1
-        Me.PIcYe1.Location = New System.Drawing.Point(158, 273)
-        Me.PIcYe1.Name = "PIcYe1"
-        Me.PIcYe1.Size = New System.Drawing.Size(42, 49)
-        Me.PIcYe1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcYe1.TabIndex = 176
-        Me.PIcYe1.TabStop = False
+        Me.PicYe1.Image = My.Resources.Resources.e_1
+        Me.PicYe1.Location = New System.Drawing.Point(158, 273)
+        Me.PicYe1.Name = "PicYe1"
+        Me.PicYe1.Size = New System.Drawing.Size(42, 49)
+        Me.PicYe1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicYe1.TabIndex = 176
+        Me.PicYe1.TabStop = False
         '
         'PicDaal1
         '
@@ -1487,25 +1487,25 @@ Partial Class Style1
         Me.PicDaal1.TabIndex = 163
         Me.PicDaal1.TabStop = False
         '
-        'PIcAlt2_1
+        'PicAlt2_1
         '
-        Me.PIcAlt2_1.Image = My.Resources.Resources.alt_1
-        Me.PIcAlt2_1.Location = New System.Drawing.Point(484, 422)
-        Me.PIcAlt2_1.Name = "PIcAlt2_1"
-        Me.PIcAlt2_1.Size = New System.Drawing.Size(64, 49)
-        Me.PIcAlt2_1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcAlt2_1.TabIndex = 164
-        Me.PIcAlt2_1.TabStop = False
+        Me.PicAlt2_1.Image = My.Resources.Resources.alt_1
+        Me.PicAlt2_1.Location = New System.Drawing.Point(484, 422)
+        Me.PicAlt2_1.Name = "PicAlt2_1"
+        Me.PicAlt2_1.Size = New System.Drawing.Size(64, 49)
+        Me.PicAlt2_1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicAlt2_1.TabIndex = 164
+        Me.PicAlt2_1.TabStop = False
         '
-        'PIcAlT1_1
+        'PicAlt1_1
         '
-        Me.PIcAlT1_1.Image = My.Resources.Resources.alt_1
-        Me.PIcAlT1_1.Location = New System.Drawing.Point(121, 422)
-        Me.PIcAlT1_1.Name = "PIcAlT1_1"
-        Me.PIcAlT1_1.Size = New System.Drawing.Size(64, 49)
-        Me.PIcAlT1_1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcAlT1_1.TabIndex = 162
-        Me.PIcAlT1_1.TabStop = False
+        Me.PicAlt1_1.Image = My.Resources.Resources.alt_1
+        Me.PicAlt1_1.Location = New System.Drawing.Point(121, 422)
+        Me.PicAlt1_1.Name = "PicAlt1_1"
+        Me.PicAlt1_1.Size = New System.Drawing.Size(64, 49)
+        Me.PicAlt1_1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicAlt1_1.TabIndex = 162
+        Me.PicAlt1_1.TabStop = False
         '
         'PicZay1
         '
@@ -1537,15 +1537,15 @@ Partial Class Style1
         Me.PicSwad1.TabIndex = 168
         Me.PicSwad1.TabStop = False
         '
-        'PIcSeen1
+        'PicSeen1
         '
-        Me.PIcSeen1.Image = My.Resources.Resources.s_1
-        Me.PIcSeen1.Location = New System.Drawing.Point(129, 323)
-        Me.PIcSeen1.Name = "PIcSeen1"
-        Me.PIcSeen1.Size = New System.Drawing.Size(42, 49)
-        Me.PIcSeen1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcSeen1.TabIndex = 169
-        Me.PIcSeen1.TabStop = False
+        Me.PicSeen1.Image = My.Resources.Resources.s_1
+        Me.PicSeen1.Location = New System.Drawing.Point(129, 323)
+        Me.PicSeen1.Name = "PicSeen1"
+        Me.PicSeen1.Size = New System.Drawing.Size(42, 49)
+        Me.PicSeen1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicSeen1.TabIndex = 169
+        Me.PicSeen1.TabStop = False
         '
         'PicApstr1
         '
@@ -1746,15 +1746,15 @@ Partial Class Style1
         Me.PicKhay2.TabIndex = 255
         Me.PicKhay2.TabStop = False
         '
-        'PicCamma2
+        'PicComma2
         '
-        Me.PicCamma2.Image = My.Resources.Resources.camma
-        Me.PicCamma2.Location = New System.Drawing.Point(409, 372)
-        Me.PicCamma2.Name = "PicCamma2"
-        Me.PicCamma2.Size = New System.Drawing.Size(44, 50)
-        Me.PicCamma2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PicCamma2.TabIndex = 254
-        Me.PicCamma2.TabStop = False
+        Me.PicComma2.Image = My.Resources.Resources.camma
+        Me.PicComma2.Location = New System.Drawing.Point(409, 372)
+        Me.PicComma2.Name = "PicComma2"
+        Me.PicComma2.Size = New System.Drawing.Size(44, 50)
+        Me.PicComma2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicComma2.TabIndex = 254
+        Me.PicComma2.TabStop = False
         '
         'Pic8_2
         '
@@ -1916,15 +1916,15 @@ Partial Class Style1
         Me.Pic4_2.TabIndex = 206
         Me.Pic4_2.TabStop = False
         '
-        'PIctay2
+        'PicTay2
         '
-        Me.PIctay2.Image = My.Resources.Resources.t
-        Me.PIctay2.Location = New System.Drawing.Point(243, 273)
-        Me.PIctay2.Name = "PIctay2"
-        Me.PIctay2.Size = New System.Drawing.Size(44, 50)
-        Me.PIctay2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIctay2.TabIndex = 205
-        Me.PIctay2.TabStop = False
+        Me.PicTay2.Image = My.Resources.Resources.t
+        Me.PicTay2.Location = New System.Drawing.Point(243, 273)
+        Me.PicTay2.Name = "PicTay2"
+        Me.PicTay2.Size = New System.Drawing.Size(44, 50)
+        Me.PicTay2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicTay2.TabIndex = 205
+        Me.PicTay2.TabStop = False
         '
         'PicGaaf2
         '
@@ -1996,15 +1996,15 @@ Partial Class Style1
         Me.Pic2_2.TabIndex = 224
         Me.Pic2_2.TabStop = False
         '
-        'PIcYe2
+        'PicYe2
         '
-        Me.PIcYe2.Image = My.Resources.Resources.e
-        Me.PIcYe2.Location = New System.Drawing.Point(157, 273)
-        Me.PIcYe2.Name = "PIcYe2"
-        Me.PIcYe2.Size = New System.Drawing.Size(44, 50)
-        Me.PIcYe2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcYe2.TabIndex = 229
-        Me.PIcYe2.TabStop = False
+        Me.PicYe2.Image = My.Resources.Resources.e
+        Me.PicYe2.Location = New System.Drawing.Point(157, 273)
+        Me.PicYe2.Name = "PicYe2"
+        Me.PicYe2.Size = New System.Drawing.Size(44, 50)
+        Me.PicYe2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicYe2.TabIndex = 229
+        Me.PicYe2.TabStop = False
         '
         'PicDaal2
         '
@@ -2016,25 +2016,25 @@ Partial Class Style1
         Me.PicDaal2.TabIndex = 228
         Me.PicDaal2.TabStop = False
         '
-        'PIcAlt2_2
+        'PicAlt2_2
         '
-        Me.PIcAlt2_2.Image = My.Resources.Resources.alt
-        Me.PIcAlt2_2.Location = New System.Drawing.Point(483, 422)
-        Me.PIcAlt2_2.Name = "PIcAlt2_2"
-        Me.PIcAlt2_2.Size = New System.Drawing.Size(64, 48)
-        Me.PIcAlt2_2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcAlt2_2.TabIndex = 227
-        Me.PIcAlt2_2.TabStop = False
+        Me.PicAlt2_2.Image = My.Resources.Resources.alt
+        Me.PicAlt2_2.Location = New System.Drawing.Point(483, 422)
+        Me.PicAlt2_2.Name = "PicAlt2_2"
+        Me.PicAlt2_2.Size = New System.Drawing.Size(64, 48)
+        Me.PicAlt2_2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicAlt2_2.TabIndex = 227
+        Me.PicAlt2_2.TabStop = False
         '
-        'PIcAlT1_2
+        'PicAlt1_2
         '
-        Me.PIcAlT1_2.Image = My.Resources.Resources.alt
-        Me.PIcAlT1_2.Location = New System.Drawing.Point(120, 422)
-        Me.PIcAlT1_2.Name = "PIcAlT1_2"
-        Me.PIcAlT1_2.Size = New System.Drawing.Size(64, 48)
-        Me.PIcAlT1_2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcAlT1_2.TabIndex = 223
-        Me.PIcAlT1_2.TabStop = False
+        Me.PicAlt1_2.Image = My.Resources.Resources.alt
+        Me.PicAlt1_2.Location = New System.Drawing.Point(120, 422)
+        Me.PicAlt1_2.Name = "PicAlt1_2"
+        Me.PicAlt1_2.Size = New System.Drawing.Size(64, 48)
+        Me.PicAlt1_2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicAlt1_2.TabIndex = 223
+        Me.PicAlt1_2.TabStop = False
         '
         'PicZay2
         '
@@ -2066,15 +2066,15 @@ Partial Class Style1
         Me.PicSwad2.TabIndex = 217
         Me.PicSwad2.TabStop = False
         '
-        'PIcSeen2
+        'PicSeen2
         '
-        Me.PIcSeen2.Image = My.Resources.Resources.s
-        Me.PIcSeen2.Location = New System.Drawing.Point(128, 323)
-        Me.PIcSeen2.Name = "PIcSeen2"
-        Me.PIcSeen2.Size = New System.Drawing.Size(44, 50)
-        Me.PIcSeen2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PIcSeen2.TabIndex = 222
-        Me.PIcSeen2.TabStop = False
+        Me.PicSeen2.Image = My.Resources.Resources.s
+        Me.PicSeen2.Location = New System.Drawing.Point(128, 323)
+        Me.PicSeen2.Name = "PicSeen2"
+        Me.PicSeen2.Size = New System.Drawing.Size(44, 50)
+        Me.PicSeen2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicSeen2.TabIndex = 222
+        Me.PicSeen2.TabStop = False
         '
         'PicApstr2
         '
@@ -2178,7 +2178,7 @@ Partial Class Style1
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.LblStage2)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.LBLaCid2)
+        Me.Controls.Add(Me.LblAcId2)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.LblUserName3)
@@ -2201,14 +2201,14 @@ Partial Class Style1
         Me.Controls.Add(Me.lblAllSeconds)
         Me.Controls.Add(Me.lblSeconds)
         Me.Controls.Add(Me.lblHrs)
-        Me.Controls.Add(Me.lblMinuts)
+        Me.Controls.Add(Me.lblMinutes)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.lblScrWrdsMin)
         Me.Controls.Add(Me.lblTtlWrdsMin)
         Me.Controls.Add(Me.lblScrLtrsMin)
-        Me.Controls.Add(Me.lblttlLtrsSec)
-        Me.Controls.Add(Me.lbLTtlLtrsMin)
-        Me.Controls.Add(Me.lblAcuracy)
+        Me.Controls.Add(Me.lblTtlLtrsSec)
+        Me.Controls.Add(Me.lblTtlLtrsMin)
+        Me.Controls.Add(Me.lblAccuracy)
         Me.Controls.Add(Me.lblRghtStrks)
         Me.Controls.Add(Me.lblWrngStrks)
         Me.Controls.Add(Me.lblTtlStrks)
@@ -2245,7 +2245,7 @@ Partial Class Style1
         Me.Controls.Add(Me.Pic9_1)
         Me.Controls.Add(Me.PicPay1)
         Me.Controls.Add(Me.PicKhay1)
-        Me.Controls.Add(Me.PicCamma1)
+        Me.Controls.Add(Me.PicComma1)
         Me.Controls.Add(Me.Pic8_1)
         Me.Controls.Add(Me.PicWao1)
         Me.Controls.Add(Me.PicLaam1)
@@ -2262,7 +2262,7 @@ Partial Class Style1
         Me.Controls.Add(Me.Picthay1)
         Me.Controls.Add(Me.PicHay1)
         Me.Controls.Add(Me.Pic4_1)
-        Me.Controls.Add(Me.PIctay1)
+        Me.Controls.Add(Me.PicTay1)
         Me.Controls.Add(Me.PicGaaf1)
         Me.Controls.Add(Me.PicTway1)
         Me.Controls.Add(Me.Pic3_1)
@@ -2270,14 +2270,14 @@ Partial Class Style1
         Me.Controls.Add(Me.PicFay1)
         Me.Controls.Add(Me.PicKKhay1)
         Me.Controls.Add(Me.Pic2_1)
-        Me.Controls.Add(Me.PIcYe1)
+        Me.Controls.Add(Me.PicYe1)
         Me.Controls.Add(Me.PicDaal1)
-        Me.Controls.Add(Me.PIcAlt2_1)
-        Me.Controls.Add(Me.PIcAlT1_1)
+        Me.Controls.Add(Me.PicAlt2_1)
+        Me.Controls.Add(Me.PicAlt1_1)
         Me.Controls.Add(Me.PicZay1)
         Me.Controls.Add(Me.pic1_1)
         Me.Controls.Add(Me.PicSwad1)
-        Me.Controls.Add(Me.PIcSeen1)
+        Me.Controls.Add(Me.PicSeen1)
         Me.Controls.Add(Me.PicApstr1)
         Me.Controls.Add(Me.picQaf1)
         Me.Controls.Add(Me.PicAlif1)
@@ -2303,7 +2303,7 @@ Partial Class Style1
         Me.Controls.Add(Me.Pic9_2)
         Me.Controls.Add(Me.PicPay2)
         Me.Controls.Add(Me.PicKhay2)
-        Me.Controls.Add(Me.PicCamma2)
+        Me.Controls.Add(Me.PicComma2)
         Me.Controls.Add(Me.Pic8_2)
         Me.Controls.Add(Me.PicWao2)
         Me.Controls.Add(Me.PicLaam2)
@@ -2320,7 +2320,7 @@ Partial Class Style1
         Me.Controls.Add(Me.Picthay2)
         Me.Controls.Add(Me.PicHay2)
         Me.Controls.Add(Me.Pic4_2)
-        Me.Controls.Add(Me.PIctay2)
+        Me.Controls.Add(Me.PicTay2)
         Me.Controls.Add(Me.PicGaaf2)
         Me.Controls.Add(Me.PicTway2)
         Me.Controls.Add(Me.Pic3_2)
@@ -2328,14 +2328,14 @@ Partial Class Style1
         Me.Controls.Add(Me.PicFay2)
         Me.Controls.Add(Me.PicKKhay2)
         Me.Controls.Add(Me.Pic2_2)
-        Me.Controls.Add(Me.PIcYe2)
+        Me.Controls.Add(Me.PicYe2)
         Me.Controls.Add(Me.PicDaal2)
-        Me.Controls.Add(Me.PIcAlt2_2)
-        Me.Controls.Add(Me.PIcAlT1_2)
+        Me.Controls.Add(Me.PicAlt2_2)
+        Me.Controls.Add(Me.PicAlt1_2)
         Me.Controls.Add(Me.PicZay2)
         Me.Controls.Add(Me.pic1_2)
         Me.Controls.Add(Me.PicSwad2)
-        Me.Controls.Add(Me.PIcSeen2)
+        Me.Controls.Add(Me.PicSeen2)
         Me.Controls.Add(Me.PicApstr2)
         Me.Controls.Add(Me.picQaf2)
         Me.Controls.Add(Me.PicAlif2)
@@ -2370,7 +2370,7 @@ Partial Class Style1
         CType(Me.Pic9_1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicPay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicKhay1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PicCamma1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicComma1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic8_1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicWao1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicLaam1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2387,7 +2387,7 @@ Partial Class Style1
         CType(Me.Picthay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicHay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic4_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIctay1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicTay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicGaaf1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicTway1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic3_1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2395,14 +2395,14 @@ Partial Class Style1
         CType(Me.PicFay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicKKhay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic2_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcYe1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicYe1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicDaal1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcAlt2_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcAlT1_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicAlt2_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicAlt1_1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicZay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pic1_1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicSwad1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcSeen1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSeen1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicApstr1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picQaf1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicAlif1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2423,7 +2423,7 @@ Partial Class Style1
         CType(Me.Pic9_2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicPay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicKhay2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PicCamma2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicComma2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic8_2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicWao2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicLaam2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2440,7 +2440,7 @@ Partial Class Style1
         CType(Me.Picthay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicHay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic4_2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIctay2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicTay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicGaaf2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicTway2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic3_2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2448,14 +2448,14 @@ Partial Class Style1
         CType(Me.PicFay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicKKhay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic2_2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcYe2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicYe2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicDaal2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcAlt2_2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcAlT1_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicAlt2_2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicAlt1_2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicZay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pic1_2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicSwad2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PIcSeen2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSeen2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicApstr2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picQaf2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicAlif2, System.ComponentModel.ISupportInitialize).EndInit()

@@ -7,9 +7,9 @@ Partial Public Class Style1
     ''' directly.
     ''' </summary>
     Sub Load_Style1()
-        TmrBesicTextFocus.Enabled = True
+        TmrBasicTextFocus.Enabled = True
         ' Interval is in milliseconds, so 1000 means one Tick per second.
-        TmrBesicTextFocus.Interval = 1000
+        TmrBasicTextFocus.Interval = 1000
         ' No Interval is set here, so this timer keeps the interval it already has on the form.
         TmrRandom.Enabled = True
         ' Reset together with enabling TmrRandom so counting starts from zero each time this runs.
@@ -23,7 +23,7 @@ Partial Public Class Style1
     ''' comma, stop, hamzo, both Shift keys, Space, both Alt keys and Caps. A key image added to
     ''' this keyboard must also be added here, or its highlight stays visible into the next lesson.
     ''' </summary>
-    Private Sub UnLoad_Tools2()
+    Private Sub Hide_TypedKeys()
 
 
         ' Order does not matter here; each line only sets Visible, and the form repaints after the
@@ -72,13 +72,13 @@ Partial Public Class Style1
         PicSwad2.Visible = False
 
 
-        PIcYe2.Visible = False
+        PicYe2.Visible = False
 
 
         PicRay2.Visible = False
 
 
-        PIctay2.Visible = False
+        PicTay2.Visible = False
 
 
         Picthay2.Visible = False
@@ -105,7 +105,7 @@ Partial Public Class Style1
         PicAlif2.Visible = False
 
 
-        PIcSeen2.Visible = False
+        PicSeen2.Visible = False
 
 
         PicDaal2.Visible = False
@@ -156,7 +156,7 @@ Partial Public Class Style1
         PicMeem2.Visible = False
 
 
-        PicCamma2.Visible = False
+        PicComma2.Visible = False
 
 
         PicStop2.Visible = False
@@ -176,10 +176,10 @@ Partial Public Class Style1
         PicSpace2.Visible = False
 
 
-        PIcAlT1_2.Visible = False
+        PicAlt1_2.Visible = False
 
 
-        PIcAlt2_2.Visible = False
+        PicAlt2_2.Visible = False
 
 
         picCaps2.Visible = False
@@ -188,10 +188,10 @@ Partial Public Class Style1
 
     ''' <summary>
     ''' Same reset for the first on-screen keyboard, the PictureBoxes whose names end in 1 or _1.
-    ''' This list must stay in step with UnLoad_Tools2, one line per key for all 53 images, so both
+    ''' This list must stay in step with Hide_TypedKeys, one line per key for all 53 images, so both
     ''' keyboards start from the same clean state.
     ''' </summary>
-    Private Sub UnLoad_Tools()
+    Private Sub Hide_TargetKeys()
 
 
         ' While hidden, a PictureBox takes no mouse input, so clicks on this area reach whatever
@@ -239,13 +239,13 @@ Partial Public Class Style1
         PicSwad1.Visible = False
 
 
-        PIcYe1.Visible = False
+        PicYe1.Visible = False
 
 
         PicRay1.Visible = False
 
 
-        PIctay1.Visible = False
+        PicTay1.Visible = False
 
 
         Picthay1.Visible = False
@@ -272,7 +272,7 @@ Partial Public Class Style1
         PicAlif1.Visible = False
 
 
-        PIcSeen1.Visible = False
+        PicSeen1.Visible = False
 
 
         PicDaal1.Visible = False
@@ -323,7 +323,7 @@ Partial Public Class Style1
         PicMeem1.Visible = False
 
 
-        PicCamma1.Visible = False
+        PicComma1.Visible = False
 
 
         PicStop1.Visible = False
@@ -343,10 +343,10 @@ Partial Public Class Style1
         PicSpace1.Visible = False
 
 
-        PIcAlT1_1.Visible = False
+        PicAlt1_1.Visible = False
 
 
-        PIcAlt2_1.Visible = False
+        PicAlt2_1.Visible = False
 
 
         picCaps1.Visible = False

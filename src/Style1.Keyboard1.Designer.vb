@@ -6,14 +6,14 @@ Partial Class Style1
     Friend WithEvents lblAllSeconds As System.Windows.Forms.Label
     Friend WithEvents lblSeconds As System.Windows.Forms.Label
     Friend WithEvents lblHrs As System.Windows.Forms.Label
-    Friend WithEvents lblMinuts As System.Windows.Forms.Label
+    Friend WithEvents lblMinutes As System.Windows.Forms.Label
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents lblScrWrdsMin As System.Windows.Forms.Label
     Friend WithEvents lblTtlWrdsMin As System.Windows.Forms.Label
     Friend WithEvents lblScrLtrsMin As System.Windows.Forms.Label
-    Friend WithEvents lblttlLtrsSec As System.Windows.Forms.Label
-    Friend WithEvents lbLTtlLtrsMin As System.Windows.Forms.Label
-    Friend WithEvents lblAcuracy As System.Windows.Forms.Label
+    Friend WithEvents lblTtlLtrsSec As System.Windows.Forms.Label
+    Friend WithEvents lblTtlLtrsMin As System.Windows.Forms.Label
+    Friend WithEvents lblAccuracy As System.Windows.Forms.Label
     Friend WithEvents lblRghtStrks As System.Windows.Forms.Label
     Friend WithEvents lblWrngStrks As System.Windows.Forms.Label
     Friend WithEvents lblTtlStrks As System.Windows.Forms.Label
@@ -50,7 +50,7 @@ Partial Class Style1
     Friend WithEvents Pic9_1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicPay1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicKhay1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PicCamma1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicComma1 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic8_1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicWao1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicLaam1 As System.Windows.Forms.PictureBox
@@ -67,7 +67,7 @@ Partial Class Style1
     Friend WithEvents Picthay1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicHay1 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic4_1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIctay1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicTay1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicGaaf1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicTway1 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic3_1 As System.Windows.Forms.PictureBox
@@ -75,12 +75,12 @@ Partial Class Style1
     Friend WithEvents PicFay1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicKKhay1 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic2_1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcYe1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicYe1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicDaal1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcAlt2_1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcAlT1_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAlt2_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAlt1_1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicZay1 As System.Windows.Forms.PictureBox
     Friend WithEvents pic1_1 As System.Windows.Forms.PictureBox
     Friend WithEvents PicSwad1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcSeen1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicSeen1 As System.Windows.Forms.PictureBox
 End Class

@@ -23,7 +23,7 @@ Partial Class Style1
     Friend WithEvents Pic9_2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicPay2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicKhay2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PicCamma2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicComma2 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic8_2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicWao2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicLaam2 As System.Windows.Forms.PictureBox
@@ -40,7 +40,7 @@ Partial Class Style1
     Friend WithEvents Picthay2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicHay2 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic4_2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIctay2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicTay2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicGaaf2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicTway2 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic3_2 As System.Windows.Forms.PictureBox
@@ -48,15 +48,15 @@ Partial Class Style1
     Friend WithEvents PicFay2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicKKhay2 As System.Windows.Forms.PictureBox
     Friend WithEvents Pic2_2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcYe2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicYe2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicDaal2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcAlt2_2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcAlT1_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAlt2_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAlt1_2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicZay2 As System.Windows.Forms.PictureBox
     Friend WithEvents pic1_2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicSwad2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PIcSeen2 As System.Windows.Forms.PictureBox
-    Friend WithEvents TmrBesicTextFocus As System.Windows.Forms.Timer
+    Friend WithEvents PicSeen2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TmrBasicTextFocus As System.Windows.Forms.Timer
     Friend WithEvents PicApstr2 As System.Windows.Forms.PictureBox
     Friend WithEvents picQaf2 As System.Windows.Forms.PictureBox
     Friend WithEvents PicAlif2 As System.Windows.Forms.PictureBox

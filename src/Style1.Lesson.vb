@@ -7,8 +7,8 @@ Partial Public Class Style1
         STTConn.ConnectionString = "Provider=Microsoft.jet.oledb.4.0; Data Source=" + Pth + "\SindhiTypingTutor.mdb; User Id=admin; Password=;"
         STTDa = New OleDb.OleDbDataAdapter(STTSql, STTConn)
         STTDs = New DataSet
-        STTDa.Fill(STTDs, "TypingTuterData")
-        STTDt = STTDs.Tables("TypingTuterData")
+        STTDa.Fill(STTDs, "TypingTutorData")
+        STTDt = STTDs.Tables("TypingTutorData")
         STTCmb = New OleDb.OleDbCommandBuilder(STTDa)
         ' Moving to row 0 and then row 1 while a label is bound copies OtherFld1 from each row.
         ' Clearing the binding afterwards keeps that text fixed. The table must have at least two
@@ -114,7 +114,7 @@ Partial Public Class Style1
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The score is saved before the application exits.
-        Finalaze_Score()
+        Finalize_Score()
         Application.Exit()
         ClearOldScoreBoard()
     End Sub
@@ -145,12 +145,12 @@ Partial Public Class Style1
         Dim TtlStrks As Double
         TtlStrks = lblTtlStrks.Text
 
-        Dim Errstrks, ErrStrks2 As Double
+        Dim Errstrks, RightStrks As Double
         Errstrks = lblWrngStrks.Text
-        ErrStrks2 = lblRghtStrks.Text
+        RightStrks = lblRghtStrks.Text
 
-        tmpLetrPersecs = lblttlLtrsSec.Text
-        AllLettPerMin = lbLTtlLtrsMin.Text
+        tmpLetrPersecs = lblTtlLtrsSec.Text
+        AllLettPerMin = lblTtlLtrsMin.Text
         tmpScrLettr = lblScrLtrsMin.Text
 
         Dim AllWrds As Double
@@ -177,7 +177,7 @@ Partial Public Class Style1
         tmpTotalTime = tmpTotalTime + AllSec
         tmpTtlStroke = tmpTtlStroke + TtlStrks
         tmpWrS = tmpWrS + Errstrks
-        tmpSrS = tmpSrS + ErrStrks2
+        tmpSrS = tmpSrS + RightStrks
 
         ' With no time or no strokes yet, the stored rates stay as they are: 0 / 0 is NaN, which
         ' the database keeps as an empty value that cannot be read back as a number.
@@ -203,24 +203,22 @@ Partial Public Class Style1
 
     End Sub
     Private Sub ClearOldScoreBoard()
-        Dim TempScr As Double
-        TempScr = 0
-        lblAllSeconds.Text = TempScr
-        lblTtlStrks.Text = TempScr
-        lblWrngStrks.Text = TempScr
-        lblRghtStrks.Text = TempScr
-        lblAcuracy.Text = TempScr
+        lblAllSeconds.Text = 0
+        lblTtlStrks.Text = 0
+        lblWrngStrks.Text = 0
+        lblRghtStrks.Text = 0
+        lblAccuracy.Text = 0
 
-        lblttlLtrsSec.Text = TempScr
-        lbLTtlLtrsMin.Text = TempScr
-        lblScrLtrsMin.Text = TempScr
+        lblTtlLtrsSec.Text = 0
+        lblTtlLtrsMin.Text = 0
+        lblScrLtrsMin.Text = 0
 
-        lblTtlWrdsMin.Text = TempScr
-        lblScrWrdsMin.Text = TempScr
+        lblTtlWrdsMin.Text = 0
+        lblScrWrdsMin.Text = 0
 
-        lblSeconds.Text = TempScr
-        lblMinuts.Text = TempScr
-        lblHrs.Text = TempScr
+        lblSeconds.Text = 0
+        lblMinutes.Text = 0
+        lblHrs.Text = 0
 
     End Sub
 
@@ -254,9 +252,9 @@ Partial Public Class Style1
         set_str()
         lblTarget.Text = str
 
-        UnLoad_Tools2()
-        UnLoad_Tools()
-        Load_Tools()
+        Hide_TypedKeys()
+        Hide_TargetKeys()
+        Show_TargetKey()
 
         ' A finished line needs Enter. That keystroke loads the next record and leaves without
         ' counting a stroke.
@@ -271,9 +269,9 @@ Partial Public Class Style1
                 set_str()
                 lblTarget.Text = str
                 RichTextBox2.Text = ""
-                UnLoad_Tools2()
-                UnLoad_Tools()
-                Load_Tools()
+                Hide_TypedKeys()
+                Hide_TargetKeys()
+                Show_TargetKey()
                 Exit Sub
             End If
         End If
@@ -299,18 +297,18 @@ Partial Public Class Style1
                 lblRghtStrks.Text = RghtStrks
                 ' TtlStrks was already raised for this key, so the divisor is never zero here. For
                 ' example, 45 right of 50 gives 90.
-                lblAcuracy.Text = (RghtStrks / TtlStrks) * 100
+                lblAccuracy.Text = (RghtStrks / TtlStrks) * 100
                 lblWrongCross.Visible = False
                 lblWrongCross2.Visible = False
                 lblWrongLtr.Visible = False
-                UnLoad_Tools2()
-                UnLoad_Tools()
-                Load_Tools()
+                Hide_TypedKeys()
+                Hide_TargetKeys()
+                Show_TargetKey()
                 lblTarget.Text = str
 
                 If RichTextBox2.Text = RichTarget.Text Then
                     lblTarget.Text = "انٽر"
-                    If (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Enter) Then
+                    If (e.KeyCode = Keys.Enter) Then
                         Nxt = 1
 
                         Call set_str()
@@ -320,9 +318,9 @@ Partial Public Class Style1
                         lblRecNo.Text = Me.BindingContext(STTDt).Position
                         RecNo = RecNo + 1
                         Call seeRecNo()
-                        UnLoad_Tools2()
-                        UnLoad_Tools()
-                        Load_Tools()
+                        Hide_TypedKeys()
+                        Hide_TargetKeys()
+                        Show_TargetKey()
                         Exit Sub
                     End If
                 End If
@@ -333,12 +331,12 @@ Partial Public Class Style1
                 TmrBlnk.Enabled = True
                 lblWrngStrks.Text = WrngStrks
 
-                lblAcuracy.Text = (RghtStrks / TtlStrks) * 100
-                UnLoad_Tools2()
-                UnLoad_Tools()
-                Load_Tools2()
-                Load_Tools()
-                Load_Tools2()
+                lblAccuracy.Text = (RghtStrks / TtlStrks) * 100
+                Hide_TypedKeys()
+                Hide_TargetKeys()
+                Show_TypedKey()
+                Show_TargetKey()
+                Show_TypedKey()
                 lblTarget.Text = str
 
                 lblWrongCross.Visible = True
@@ -378,12 +376,12 @@ Partial Public Class Style1
         If ProgressBar1.Value >= 295 Then
             tmrSpeed.Enabled = False
             TmrRandom.Enabled = False
-            TmrBesicTextFocus.Enabled = False
+            TmrBasicTextFocus.Enabled = False
             txtBasicText.Enabled = False
             ScoreSql = "Select * from ScoreTable where AcName = ?"
             Load_Score_Database()
             Bind_ScoreDatabase()
-            Call Finalaze_Score()
+            Call Finalize_Score()
             Call ClearOldScoreBoard()
             Label2.Visible = True
             txtBasicText.Focus()
@@ -392,19 +390,19 @@ Partial Public Class Style1
             Exit Sub
         End If
 
-        lblSeconds.Text = secondZZ
-        secondZZ = secondZZ + 1
+        lblSeconds.Text = seconds
+        seconds = seconds + 1
         lblSeconds.Text = lblSeconds.Text + 1
         If lblSeconds.Text >= 60 Then
-            lblMinuts.Text = lblMinuts.Text + 1
-            secondZZ = 0
-            lblSeconds.Text = secondZZ
+            lblMinutes.Text = lblMinutes.Text + 1
+            seconds = 0
+            lblSeconds.Text = seconds
         End If
-        If lblMinuts.Text >= 60 Then
+        If lblMinutes.Text >= 60 Then
             lblHrs.Text = lblHrs.Text + 1
-            lblMinuts.Text = 0
-            secondZZ = 0
-            lblSeconds.Text = secondZZ
+            lblMinutes.Text = 0
+            seconds = 0
+            lblSeconds.Text = seconds
         End If
         ' Each keystroke resets savetime. After five ticks with no key the timer stops, so idle
         ' time is not added to the elapsed seconds.
@@ -416,15 +414,15 @@ Partial Public Class Style1
 
         ' Session rates use this session's strokes and seconds only. 150 strokes in 60 s give 150
         ' letters and 30 words per minute.
-        lblttlLtrsSec.Text = lblTtlStrks.Text / lblAllSeconds.Text
-        lbLTtlLtrsMin.Text = lblTtlStrks.Text / lblAllSeconds.Text * 60
+        lblTtlLtrsSec.Text = lblTtlStrks.Text / lblAllSeconds.Text
+        lblTtlLtrsMin.Text = lblTtlStrks.Text / lblAllSeconds.Text * 60
         lblTtlWrdsMin.Text = lblTtlStrks.Text / 5 / lblAllSeconds.Text * 60
         lblScrWrdsMin.Text = lblRghtStrks.Text / 5 / lblAllSeconds.Text * 60
         lblScrLtrsMin.Text = lblRghtStrks.Text / lblAllSeconds.Text * 60
 
     End Sub
 
-    Private Sub TmrBesicTextFocus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBesicTextFocus.Tick
+    Private Sub TmrBasicTextFocus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBasicTextFocus.Tick
         txtBasicText.Focus()
     End Sub
 
@@ -433,7 +431,7 @@ Partial Public Class Style1
         Me.Dispose()
     End Sub
 
-    Private Sub Finalaze_Score()
+    Private Sub Finalize_Score()
         ' updateScore must run before UpdateDataBase so the combined totals are the ones saved.
         ' Reloading then refreshes the bound labels from the database.
         Call updateScore()
@@ -453,7 +451,7 @@ Partial Public Class Style1
         Nxt = 0
         sps = 0
         ProgressBar1.Value = 0
-        TmrBesicTextFocus.Enabled = False
+        TmrBasicTextFocus.Enabled = False
         TmrBlnk.Enabled = False
         TmrRandom.Enabled = False
         tmrSpeed.Enabled = False
@@ -528,9 +526,9 @@ Partial Public Class Style1
         lblRecNo.Text = 0
         txtBasicText.Enabled = True
         Load_Style1()
-        UnLoad_Tools()
-        UnLoad_Tools2()
-        Load_Tools()
+        Hide_TargetKeys()
+        Hide_TypedKeys()
+        Show_TargetKey()
         Load_Database()
 
         Finger_R_lt()
@@ -545,8 +543,8 @@ Partial Public Class Style1
         Finger_L_Tmb()
     End Sub
     Private Sub Bind_ScoreDatabase()
-        LBLaCid2.DataBindings.Clear()
-        LBLaCid2.DataBindings.Add("text", ScoreDt, "acid")
+        LblAcId2.DataBindings.Clear()
+        LblAcId2.DataBindings.Add("text", ScoreDt, "acid")
         LblStage2.DataBindings.Clear()
         LblStage2.DataBindings.Add("text", ScoreDt, "Stage")
         LblAcName2.DataBindings.Clear()
@@ -574,17 +572,17 @@ Partial Public Class Style1
     End Sub
     Private Sub Style1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RecNo = 0
-        secondZZ = 0
+        seconds = 0
         ScoreSql = "Select * from ScoreTable where AcName = ?"
         Load_Score_Database()
         Bind_ScoreDatabase()
-        Call load_ExercieseNum()
+        Call load_ExerciseNum()
 
         Call LoadEx1_form()
 
     End Sub
 
-    Private Sub load_ExercieseNum()
+    Private Sub load_ExerciseNum()
         ' The stage label names the table to read. It has to be bound to the user's score row
         ' first, which is why Style1_Load calls Bind_ScoreDatabase before this.
         STTSql = "Select * from " + LblStage2.Text + " order By LTrID"
@@ -596,38 +594,38 @@ Partial Public Class Style1
         ' Stage names have the form "Exercise" plus N_M, and the number starts at character 9. The
         ' four-character slice has three characters when N has one digit ("1_2") and four when it
         ' has two ("12_3").
-        Dim tmpSstr As String = Mid(LblStage2.Text, 9, 4)
-        Dim Ts1, Ts2 As Integer
-        Ts1 = 0
-        Ts2 = 0
-        Select Case (Len(tmpSstr) - 3)
+        Dim StageStr As String = Mid(LblStage2.Text, 9, 4)
+        Dim StageNo, PartNo As Integer
+        StageNo = 0
+        PartNo = 0
+        Select Case (Len(StageStr) - 3)
             Case 0
-                Ts1 = Mid(LblStage2.Text, 9, 1)
-                Ts2 = Mid(LblStage2.Text, 11, 1)
+                StageNo = Mid(LblStage2.Text, 9, 1)
+                PartNo = Mid(LblStage2.Text, 11, 1)
             Case 1
-                Ts1 = Mid(LblStage2.Text, 9, 2)
-                Ts2 = Mid(LblStage2.Text, 12, 1)
+                StageNo = Mid(LblStage2.Text, 9, 2)
+                PartNo = Mid(LblStage2.Text, 12, 1)
         End Select
 
         ' Steps back through the same ranges. Exercise6_1 goes to Exercise5_3, and Exercise1_1
         ' wraps to Exercise26_3.
-        If Ts2 > 1 Then
-            Ts2 = Ts2 - 1
+        If PartNo > 1 Then
+            PartNo = PartNo - 1
         Else
-            Ts2 = 3
-            If Ts1 > 1 Then
-                Ts1 = Ts1 - 1
+            PartNo = 3
+            If StageNo > 1 Then
+                StageNo = StageNo - 1
             Else
-                Ts1 = 26
+                StageNo = 26
             End If
         End If
-        LblStage2.Text = "Exercise" + CType(Ts1, String) + "_" + CType(Ts2, String)
+        LblStage2.Text = "Exercise" & StageNo & "_" & PartNo
 
         RichTextBox2.Text = ""
         Label2.Visible = False
-        Call load_ExercieseNum()
+        Call load_ExerciseNum()
         ' The current session is saved before the new exercise's table is loaded.
-        Call Finalaze_Score()
+        Call Finalize_Score()
         Call LoadEx1_form()
         Call ClearOldScoreBoard()
     End Sub
@@ -635,36 +633,36 @@ Partial Public Class Style1
         ScoreSql = "Select * from ScoreTable where AcName = ?"
         Load_Score_Database()
         Bind_ScoreDatabase()
-        Dim tmpSstr As String = Mid(LblStage2.Text, 9, 4)
-        Dim Ts1, Ts2 As Integer
-        Ts1 = 0
-        Ts2 = 0
-        Select Case (Len(tmpSstr) - 3)
+        Dim StageStr As String = Mid(LblStage2.Text, 9, 4)
+        Dim StageNo, PartNo As Integer
+        StageNo = 0
+        PartNo = 0
+        Select Case (Len(StageStr) - 3)
             Case 0
-                Ts1 = Mid(LblStage2.Text, 9, 1)
-                Ts2 = Mid(LblStage2.Text, 11, 1)
+                StageNo = Mid(LblStage2.Text, 9, 1)
+                PartNo = Mid(LblStage2.Text, 11, 1)
             Case 1
-                Ts1 = Mid(LblStage2.Text, 9, 2)
-                Ts2 = Mid(LblStage2.Text, 12, 1)
+                StageNo = Mid(LblStage2.Text, 9, 2)
+                PartNo = Mid(LblStage2.Text, 12, 1)
         End Select
 
         ' M runs from 1 to 3 and N from 1 to 26. Exercise5_3 goes to Exercise6_1, and Exercise26_3
         ' wraps to Exercise1_1.
-        If Ts2 < 3 Then
-            Ts2 = Ts2 + 1
+        If PartNo < 3 Then
+            PartNo = PartNo + 1
         Else
-            Ts2 = 1
-            If Ts1 < 26 Then
-                Ts1 = Ts1 + 1
+            PartNo = 1
+            If StageNo < 26 Then
+                StageNo = StageNo + 1
             Else
-                Ts1 = 1
+                StageNo = 1
             End If
         End If
-        LblStage2.Text = "Exercise" + CType(Ts1, String) + "_" + CType(Ts2, String)
+        LblStage2.Text = "Exercise" & StageNo & "_" & PartNo
         RichTextBox2.Text = ""
         Label2.Visible = False
-        Call load_ExercieseNum()
-        Call Finalaze_Score()
+        Call load_ExerciseNum()
+        Call Finalize_Score()
         Call LoadEx1_form()
         Call ClearOldScoreBoard()
 

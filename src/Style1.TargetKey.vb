@@ -6,19 +6,18 @@ Partial Public Class Style1
     ''' that types it. It only ever sets images visible and never hides any, so images lit for an
     ''' earlier character stay lit unless they are hidden before this runs.
     ''' </summary>
-    Private Sub Load_Tools()
+    Private Sub Show_TargetKey()
         'This subrouting has no code with respect to English Keyboard
 
-        Dim Ch As String = str
         ' Select Case takes the first matching Case, so a value listed twice only ever runs its
         ' earlier branch. With no Case Else, an unlisted character changes nothing and moves no
         ' finger.
-        Select Case Ch 'Load Sindhi Images from the cases below
+        Select Case str 'Load Sindhi Images from the cases below
             ' lblStart.Text and lblEnd.Text are read on every call, so editing those labels
             ' changes which character lands here. These two branches light images but call no
             ' finger routine.
             Case lblStart.Text
-                PicCamma1.Visible = True
+                PicComma1.Visible = True
                 PicShift2_1.Visible = True
             Case lblEnd.Text
                 PicStop1.Visible = True
@@ -30,7 +29,7 @@ Partial Public Class Style1
                 PicAlif1.Visible = True
                 Finger_L_lt()
             Case "س"
-                PIcSeen1.Visible = True
+                PicSeen1.Visible = True
                 Finger_L_Rng()
             Case "د"
                 PicDaal1.Visible = True
@@ -66,7 +65,7 @@ Partial Public Class Style1
                 PicShift1_1.Visible = True
                 Finger_L_lt()
             Case "ش"
-                PIcSeen1.Visible = True
+                PicSeen1.Visible = True
                 PicShift1_1.Visible = True
                 Finger_L_Rng()
             Case "ڊ"
@@ -115,13 +114,13 @@ Partial Public Class Style1
                 PicSwad1.Visible = True
                 Finger_L_Rng()
             Case "ي"
-                PIcYe1.Visible = True
+                PicYe1.Visible = True
                 Finger_L_mdl()
             Case "ر"
                 PicRay1.Visible = True
                 Finger_L_Pnt()
             Case "ت"
-                PIctay1.Visible = True
+                PicTay1.Visible = True
                 Finger_L_Pnt()
             Case "ٿ"
                 Picthay1.Visible = True
@@ -160,7 +159,7 @@ Partial Public Class Style1
                 PicShift1_1.Visible = True
                 Finger_L_Rng()
             Case "ِ" 'ZAYR 'WER
-                PIcYe1.Visible = True
+                PicYe1.Visible = True
                 PicShift1_1.Visible = True
                 Finger_L_mdl()
             Case "ڙ" 'ZABAR RAY
@@ -168,7 +167,7 @@ Partial Public Class Style1
                 PicShift1_1.Visible = True
                 Finger_L_Pnt()
             Case "ٽ" 'ZABAR TAY
-                PIctay1.Visible = True
+                PicTay1.Visible = True
                 PicShift1_1.Visible = True
                 Finger_L_Pnt()
             Case "ث"
@@ -230,7 +229,7 @@ Partial Public Class Style1
                 PicMeem1.Visible = True
                 Finger_R_Pnt()
             Case "،"
-                PicCamma1.Visible = True
+                PicComma1.Visible = True
                 Finger_R_mdl()
             Case "."
                 PicStop1.Visible = True

@@ -4,7 +4,7 @@ Partial Public Class Style1
 
 
     ' Procedure that load childs control visibility
-    Private Sub Load_Tools2()
+    Private Sub Show_TypedKey()
         ' Nothing below runs when the learner's text equals str. This procedure only ever turns
         ' pictures on, so a picture shown here stays visible until other code hides it.
         If Not (txtBasicText.Text = str) Then
@@ -19,9 +19,9 @@ Partial Public Class Style1
                 ' below. If either label equals one of those characters, the label's picture is
                 ' shown instead.
                 Case lblStart.Text : PicStop2.Visible = True
-                Case lblEnd.Text : PicCamma2.Visible = True
+                Case lblEnd.Text : PicComma2.Visible = True
                 Case "ا" : PicAlif2.Visible = True
-                Case "س" : PIcSeen2.Visible = True
+                Case "س" : PicSeen2.Visible = True
                 Case "د" : PicDaal2.Visible = True
                 Case "ف" : PicFay2.Visible = True
                 Case "گ" : PicGaaf2.Visible = True
@@ -34,7 +34,7 @@ Partial Public Class Style1
                 ' A shifted character turns on two pictures, its base key and a Shift key, so a
                 ' new shifted entry needs both.
                 Case "آ" : PicAlif2.Visible = True : PicShift1_2.Visible = True
-                Case "ش" : PIcSeen2.Visible = True : PicShift1_2.Visible = True
+                Case "ش" : PicSeen2.Visible = True : PicShift1_2.Visible = True
                 Case "ڊ" : PicDaal2.Visible = True : PicShift1_2.Visible = True
                 Case "ڦ" : PicFay2.Visible = True : PicShift1_2.Visible = True
                 Case "گھ" : PicGaaf2.Visible = True : PicShift1_2.Visible = True
@@ -48,9 +48,9 @@ Partial Public Class Style1
                 Case "ـ" : PicNgay2.Visible = True : PicShift2_2.Visible = True
                 Case "ق" : picQaf2.Visible = True
                 Case "ص" : PicSwad2.Visible = True
-                Case "ي" : PIcYe2.Visible = True
+                Case "ي" : PicYe2.Visible = True
                 Case "ر" : PicRay2.Visible = True
-                Case "ت" : PIctay2.Visible = True
+                Case "ت" : PicTay2.Visible = True
                 Case "ٿ" : Picthay2.Visible = True
                 Case "ع" : PicAin2.Visible = True
                 Case "ڳ" : PicGgay2.Visible = True
@@ -62,9 +62,9 @@ Partial Public Class Style1
 
                 Case "َ" : picQaf2.Visible = True : PicShift1_2.Visible = True
                 Case "ض" : PicSwad2.Visible = True : PicShift1_2.Visible = True
-                Case "ِ" : PIcYe2.Visible = True : PicShift1_2.Visible = True
+                Case "ِ" : PicYe2.Visible = True : PicShift1_2.Visible = True
                 Case "ڙ" : PicRay2.Visible = True : PicShift1_2.Visible = True
-                Case "ٽ" : PIctay2.Visible = True : PicShift1_2.Visible = True
+                Case "ٽ" : PicTay2.Visible = True : PicShift1_2.Visible = True
                 Case "ث" : Picthay2.Visible = True : PicShift2_2.Visible = True
                 Case "غ" : PicAin2.Visible = True : PicShift2_2.Visible = True
                 Case "ھ" : PicGgay2.Visible = True : PicShift2_2.Visible = True
@@ -82,7 +82,7 @@ Partial Public Class Style1
                 Case "ب" : PicBay2.Visible = True
                 Case "ن" : PicNoon2.Visible = True
                 Case "م" : PicMeem2.Visible = True
-                Case "،" : PicCamma2.Visible = True
+                Case "،" : PicComma2.Visible = True
                 Case "." : PicStop2.Visible = True
                 Case "ئ" : PicHamzo2.Visible = True
 

@@ -32,7 +32,7 @@ Partial Public Class Style1
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents LblStage2 As System.Windows.Forms.Label
-    Friend WithEvents LBLaCid2 As System.Windows.Forms.Label
+    Friend WithEvents LblAcId2 As System.Windows.Forms.Label
     Friend WithEvents LBLWordsGame2 As System.Windows.Forms.Label
     Friend WithEvents LBLLtrsGame2 As System.Windows.Forms.Label
     Friend WithEvents LBLBalWordsPerMin2 As System.Windows.Forms.Label
@@ -91,7 +91,7 @@ Partial Public Class Style1
     ''' </summary>
     Dim rndLtr As Integer
     Dim RndTime As Integer
-    Dim secondZZ As Integer
+    Dim seconds As Integer
     ''' <summary>
     ''' Seeded from the clock when the form object is built, so each form draws its own sequence.
     ''' </summary>

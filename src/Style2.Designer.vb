@@ -26,7 +26,7 @@ Partial Class Style2
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Style2))
         Me.Label20 = New System.Windows.Forms.Label()
         Me.LblStage2 = New System.Windows.Forms.Label()
-        Me.LBLaCid2 = New System.Windows.Forms.Label()
+        Me.LblAcId2 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.lblWrongCross2 = New System.Windows.Forms.Label()
         Me.lblWrongCross = New System.Windows.Forms.Label()
@@ -42,7 +42,7 @@ Partial Class Style2
         Me.lblEnd = New System.Windows.Forms.Label()
         Me.lblStart = New System.Windows.Forms.Label()
         Me.TmrBlnk = New System.Windows.Forms.Timer(Me.components)
-        Me.TmrBesicTextFocus = New System.Windows.Forms.Timer(Me.components)
+        Me.TmrBasicTextFocus = New System.Windows.Forms.Timer(Me.components)
         Me.TmrRandom = New System.Windows.Forms.Timer(Me.components)
         Me.tmrSpeed = New System.Windows.Forms.Timer(Me.components)
         Me.lblTarget = New System.Windows.Forms.Label()
@@ -73,16 +73,16 @@ Partial Class Style2
         Me.LblStage2.TabIndex = 804
         Me.LblStage2.Text = "00"
         '
-        'LBLaCid2
+        'LblAcId2
         '
-        Me.LBLaCid2.AutoSize = True
-        Me.LBLaCid2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.LBLaCid2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.LBLaCid2.Location = New System.Drawing.Point(984, 195)
-        Me.LBLaCid2.Name = "LBLaCid2"
-        Me.LBLaCid2.Size = New System.Drawing.Size(29, 30)
-        Me.LBLaCid2.TabIndex = 805
-        Me.LBLaCid2.Text = "00"
+        Me.LblAcId2.AutoSize = True
+        Me.LblAcId2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.LblAcId2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.LblAcId2.Location = New System.Drawing.Point(984, 195)
+        Me.LblAcId2.Name = "LblAcId2"
+        Me.LblAcId2.Size = New System.Drawing.Size(29, 30)
+        Me.LblAcId2.TabIndex = 805
+        Me.LblAcId2.Text = "00"
         '
         'Label2
         '
@@ -239,9 +239,9 @@ Partial Class Style2
         '
         Me.TmrBlnk.Interval = 1000
         '
-        'TmrBesicTextFocus
+        'TmrBasicTextFocus
         '
-        Me.TmrBesicTextFocus.Interval = 1000
+        Me.TmrBasicTextFocus.Interval = 1000
         '
         'TmrRandom
         '
@@ -336,7 +336,7 @@ Partial Class Style2
         Me.Controls.Add(Me.RichTextBox2)
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.LblStage2)
-        Me.Controls.Add(Me.LBLaCid2)
+        Me.Controls.Add(Me.LblAcId2)
         Me.Controls.Add(Me.lblWrongCross2)
         Me.Controls.Add(Me.lblWrongCross)
         Me.Controls.Add(Me.lblWrongLtr)
@@ -364,7 +364,7 @@ Partial Class Style2
     End Sub
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents LblStage2 As System.Windows.Forms.Label
-    Friend WithEvents LBLaCid2 As System.Windows.Forms.Label
+    Friend WithEvents LblAcId2 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lblWrongCross2 As System.Windows.Forms.Label
     Friend WithEvents lblWrongCross As System.Windows.Forms.Label
@@ -382,7 +382,7 @@ Partial Class Style2
     Friend WithEvents lblEnd As System.Windows.Forms.Label
     Friend WithEvents lblStart As System.Windows.Forms.Label
     Friend WithEvents TmrBlnk As System.Windows.Forms.Timer
-    Friend WithEvents TmrBesicTextFocus As System.Windows.Forms.Timer
+    Friend WithEvents TmrBasicTextFocus As System.Windows.Forms.Timer
     Friend WithEvents TmrRandom As System.Windows.Forms.Timer
     Friend WithEvents tmrSpeed As System.Windows.Forms.Timer
     Friend WithEvents Button4 As System.Windows.Forms.Button

@@ -6,15 +6,15 @@ Public Class Style2
 
     Sub Load_Style2()
         ' Pulls focus back to the input box every second.
-        TmrBesicTextFocus.Enabled = True
-        TmrBesicTextFocus.Interval = 1000
+        TmrBasicTextFocus.Enabled = True
+        TmrBasicTextFocus.Interval = 1000
     End Sub
 
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Application.Exit()
     End Sub
-    Private Sub TmrBesicTextFocus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBesicTextFocus.Tick
+    Private Sub TmrBasicTextFocus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBasicTextFocus.Tick
         txtBasictext.Focus()
     End Sub
 
@@ -24,7 +24,7 @@ Public Class Style2
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         txtBasictext.Enabled = False
-        TmrBesicTextFocus.Enabled = False
+        TmrBasicTextFocus.Enabled = False
         Button4.Visible = True
         RichTextBox2.Text = ""
         Nxt = 1
@@ -45,7 +45,7 @@ Public Class Style2
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         rICHtARGET.Enabled = True
         RichTextBox2.Enabled = True
-        TmrBesicTextFocus.Enabled = True
+        TmrBasicTextFocus.Enabled = True
         txtBasictext.Enabled = True
         str = rICHtARGET.Text
         str = Mid(str, Nxt, 1)
@@ -147,7 +147,7 @@ Public Class Style2
         ' The passage is done once the copied text is as long as the whole passage.
         If i >= Len(rICHtARGET.Text) Then
             MsgBox("You have worked")
-            TmrBesicTextFocus.Enabled = False
+            TmrBasicTextFocus.Enabled = False
             Label2.Visible = True
             
             Exit Sub
@@ -165,7 +165,7 @@ Public Class Style2
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         txtBasictext.Enabled = False
-        TmrBesicTextFocus.Enabled = False
+        TmrBasicTextFocus.Enabled = False
         Button4.Visible = True
         RichTextBox2.Text = ""
         Nxt = 1

@@ -24,7 +24,7 @@ Public Class Style1Tests
         Type(f.txtBasicText, "ڪ")
         Assert.AreEqual("1", f.lblWrngStrks.Text)
         Assert.AreEqual("2", f.lblTtlStrks.Text)
-        Assert.AreEqual("50", f.lblAcuracy.Text)
+        Assert.AreEqual("50", f.lblAccuracy.Text)
         Assert.AreEqual("وٿي", f.lblTarget.Text)
         Assert.IsTrue(f.lblWrongCross.Visible)
         Assert.AreEqual("ڪ", f.lblWrongLtr.Text)
