@@ -48,9 +48,9 @@ Partial Class Style2
         Me.lblTarget = New System.Windows.Forms.Label()
         Me.PictureBox5 = New System.Windows.Forms.PictureBox()
         Me.Button4 = New System.Windows.Forms.Button()
-        Me.tXTrETURNKEY = New System.Windows.Forms.RichTextBox()
-        Me.rICHtARGET = New System.Windows.Forms.RichTextBox()
-        Me.txtBasictext = New System.Windows.Forms.RichTextBox()
+        Me.txtReturnKey = New System.Windows.Forms.RichTextBox()
+        Me.RichTarget = New System.Windows.Forms.RichTextBox()
+        Me.txtBasicText = New System.Windows.Forms.RichTextBox()
         Me.Button2 = New System.Windows.Forms.Button()
         CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -283,34 +283,34 @@ Partial Class Style2
         Me.Button4.Text = "شروع"
         Me.Button4.UseVisualStyleBackColor = True
         '
-        'tXTrETURNKEY
+        'txtReturnKey
         '
-        Me.tXTrETURNKEY.Font = New System.Drawing.Font("MB Lateefi", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.tXTrETURNKEY.Location = New System.Drawing.Point(102, 525)
-        Me.tXTrETURNKEY.Name = "tXTrETURNKEY"
-        Me.tXTrETURNKEY.Size = New System.Drawing.Size(98, 74)
-        Me.tXTrETURNKEY.TabIndex = 811
-        Me.tXTrETURNKEY.Text = ""
+        Me.txtReturnKey.Font = New System.Drawing.Font("MB Lateefi", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.txtReturnKey.Location = New System.Drawing.Point(102, 525)
+        Me.txtReturnKey.Name = "txtReturnKey"
+        Me.txtReturnKey.Size = New System.Drawing.Size(98, 74)
+        Me.txtReturnKey.TabIndex = 811
+        Me.txtReturnKey.Text = ""
         '
-        'rICHtARGET
+        'RichTarget
         '
-        Me.rICHtARGET.Enabled = False
-        Me.rICHtARGET.Font = New System.Drawing.Font("MB Lateefi", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.rICHtARGET.Location = New System.Drawing.Point(49, 8)
-        Me.rICHtARGET.Name = "rICHtARGET"
-        Me.rICHtARGET.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.rICHtARGET.Size = New System.Drawing.Size(810, 253)
-        Me.rICHtARGET.TabIndex = 812
-        Me.rICHtARGET.Text = resources.GetString("rICHtARGET.Text")
+        Me.RichTarget.Enabled = False
+        Me.RichTarget.Font = New System.Drawing.Font("MB Lateefi", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.RichTarget.Location = New System.Drawing.Point(49, 8)
+        Me.RichTarget.Name = "RichTarget"
+        Me.RichTarget.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.RichTarget.Size = New System.Drawing.Size(810, 253)
+        Me.RichTarget.TabIndex = 812
+        Me.RichTarget.Text = resources.GetString("RichTarget.Text")
         '
-        'txtBasictext
+        'txtBasicText
         '
-        Me.txtBasictext.Font = New System.Drawing.Font("MB Lateefi", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.txtBasictext.Location = New System.Drawing.Point(589, 533)
-        Me.txtBasictext.Name = "txtBasictext"
-        Me.txtBasictext.Size = New System.Drawing.Size(98, 111)
-        Me.txtBasictext.TabIndex = 813
-        Me.txtBasictext.Text = ""
+        Me.txtBasicText.Font = New System.Drawing.Font("MB Lateefi", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.txtBasicText.Location = New System.Drawing.Point(589, 533)
+        Me.txtBasicText.Name = "txtBasicText"
+        Me.txtBasicText.Size = New System.Drawing.Size(98, 111)
+        Me.txtBasicText.TabIndex = 813
+        Me.txtBasicText.Text = ""
         '
         'Button2
         '
@@ -331,7 +331,7 @@ Partial Class Style2
         Me.ClientSize = New System.Drawing.Size(1025, 746)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.rICHtARGET)
+        Me.Controls.Add(Me.RichTarget)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.RichTextBox2)
         Me.Controls.Add(Me.Label20)
@@ -351,8 +351,8 @@ Partial Class Style2
         Me.Controls.Add(Me.lblRecNo)
         Me.Controls.Add(Me.lblEnd)
         Me.Controls.Add(Me.lblStart)
-        Me.Controls.Add(Me.tXTrETURNKEY)
-        Me.Controls.Add(Me.txtBasictext)
+        Me.Controls.Add(Me.txtReturnKey)
+        Me.Controls.Add(Me.txtBasicText)
         Me.MaximumSize = New System.Drawing.Size(1033, 780)
         Me.MinimumSize = New System.Drawing.Size(1022, 736)
         Me.Name = "Style2"
@@ -386,8 +386,8 @@ Partial Class Style2
     Friend WithEvents TmrRandom As System.Windows.Forms.Timer
     Friend WithEvents tmrSpeed As System.Windows.Forms.Timer
     Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents tXTrETURNKEY As System.Windows.Forms.RichTextBox
-    Friend WithEvents rICHtARGET As System.Windows.Forms.RichTextBox
-    Friend WithEvents txtBasictext As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtReturnKey As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTarget As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtBasicText As System.Windows.Forms.RichTextBox
     Friend WithEvents Button2 As System.Windows.Forms.Button
 End Class

@@ -2,7 +2,7 @@ Public Class Style2
 
     Dim str As String
     Dim Nxt As Integer
-    Dim Litretno As Integer
+    Dim LiteratureNo As Integer
 
     Sub Load_Style2()
         ' Pulls focus back to the input box every second.
@@ -15,80 +15,80 @@ Public Class Style2
         Application.Exit()
     End Sub
     Private Sub TmrBasicTextFocus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrBasicTextFocus.Tick
-        txtBasictext.Focus()
+        txtBasicText.Focus()
     End Sub
 
     Private Sub Style2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        txtBasictext.Focus()
+        txtBasicText.Focus()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        txtBasictext.Enabled = False
+        txtBasicText.Enabled = False
         TmrBasicTextFocus.Enabled = False
         Button4.Visible = True
         RichTextBox2.Text = ""
         Nxt = 1
-        Select Case Litretno
+        Select Case LiteratureNo
             ' Passages run 1 to 7, so going back from 1 wraps to 7.
             Case Is < 2
-                Litretno = 7
+                LiteratureNo = 7
             Case Else
-                Litretno = Litretno - 1
+                LiteratureNo = LiteratureNo - 1
         End Select
-        Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"
-        rICHtARGET.LoadFile(path)
-        rICHtARGET.RightToLeft = Windows.Forms.RightToLeft.Yes
+        Dim path As String = Application.StartupPath & "\literature" & LiteratureNo & ".rtf"
+        RichTarget.LoadFile(path)
+        RichTarget.RightToLeft = Windows.Forms.RightToLeft.Yes
         RichTextBox2.RightToLeft = Windows.Forms.RightToLeft.Yes
 
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        rICHtARGET.Enabled = True
+        RichTarget.Enabled = True
         RichTextBox2.Enabled = True
         TmrBasicTextFocus.Enabled = True
-        txtBasictext.Enabled = True
-        str = rICHtARGET.Text
+        txtBasicText.Enabled = True
+        str = RichTarget.Text
         str = Mid(str, Nxt, 1)
-        rICHtARGET.Focus()
-        rICHtARGET.SelectionStart = Nxt - 1
-        rICHtARGET.SelectionLength = 1
-        rICHtARGET.SelectionFont = New Font("mB lATEEFI", 15, FontStyle.Underline)
-        Select Case rICHtARGET.SelectedText
+        RichTarget.Focus()
+        RichTarget.SelectionStart = Nxt - 1
+        RichTarget.SelectionLength = 1
+        RichTarget.SelectionFont = New Font("MB Lateefi", 15, FontStyle.Underline)
+        Select Case RichTarget.SelectedText
             Case " "
                 lblTarget.Text = "وٿي"
-            Case tXTrETURNKEY.Text
+            Case txtReturnKey.Text
                 lblTarget.Text = "انٽر"
             Case Else
-                lblTarget.Text = rICHtARGET.SelectedText
+                lblTarget.Text = RichTarget.SelectedText
         End Select
         Button4.Visible = False
        
     End Sub
 
-    Private Sub txtBasictext_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBasictext.KeyUp
+    Private Sub txtBasicText_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBasicText.KeyUp
        
     End Sub
 
-    Private Sub txtBasictext_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBasictext.TextChanged
+    Private Sub txtBasicText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBasicText.TextChanged
 
         ' Clearing the input box below fires this handler again with empty text, so that second
         ' call must stop here.
-        If txtBasictext.Text = "" Then
+        If txtBasicText.Text = "" Then
             Exit Sub
         End If
 
         ' A match needs the input to equal the one character selected in the passage, so that
         ' selection must always hold exactly the next character.
-        If txtBasictext.Text = rICHtARGET.SelectedText Then
+        If txtBasicText.Text = RichTarget.SelectedText Then
 
             Nxt = Nxt + 1
-            rICHtARGET.Focus()
-            rICHtARGET.SelectionStart = 0
+            RichTarget.Focus()
+            RichTarget.SelectionStart = 0
             ' Nxt is 1-based and has just moved past the matched character, so this selects every
             ' character typed correctly so far. Example: after three matches Nxt is 4 and three
             ' characters are copied.
-            rICHtARGET.SelectionLength = Nxt - 1
-            RichTextBox2.Text = rICHtARGET.SelectedText
+            RichTarget.SelectionLength = Nxt - 1
+            RichTextBox2.Text = RichTarget.SelectedText
             RichTextBox2.Focus()
             RichTextBox2.SelectionStart = Len(RichTextBox2.Text) - 1
             RichTextBox2.SelectionLength = 1
@@ -103,13 +103,13 @@ Public Class Style2
 
 
         Else
-            Select Case txtBasictext.Text
+            Select Case txtBasicText.Text
                 Case " "
                     lblWrongLtr.Text = "وٿي"
-                Case tXTrETURNKEY.Text
+                Case txtReturnKey.Text
                     lblWrongLtr.Text = "انٽر"
                 Case Else
-                    lblWrongLtr.Text = txtBasictext.Text
+                    lblWrongLtr.Text = txtBasicText.Text
             End Select
             lblWrongCross.Visible = True
             lblWrongCross2.Visible = True
@@ -118,34 +118,32 @@ Public Class Style2
 
         End If
 
-        str = rICHtARGET.Text
+        str = RichTarget.Text
         str = Mid(str, Nxt, 1)
-        rICHtARGET.Focus()
+        RichTarget.Focus()
         ' Nxt is 1-based (as Mid uses) while SelectionStart is 0-based, hence the minus one.
-        rICHtARGET.SelectionStart = Nxt - 1
-        rICHtARGET.SelectionLength = 1
-        rICHtARGET.SelectionFont = New Font("mB lATEEFI", 15, FontStyle.Underline)
+        RichTarget.SelectionStart = Nxt - 1
+        RichTarget.SelectionLength = 1
+        RichTarget.SelectionFont = New Font("MB Lateefi", 15, FontStyle.Underline)
 
 
-        txtBasictext.Focus()
+        txtBasicText.Focus()
         ' Emptying the box readies it for the next key and re-enters this handler, which exits at
         ' the empty check.
-        txtBasictext.Text = ""
+        txtBasicText.Text = ""
 
-        Select Case rICHtARGET.SelectedText
+        Select Case RichTarget.SelectedText
             Case " "
                 lblTarget.Text = "وٿي"
-            Case tXTrETURNKEY.Text
+            Case txtReturnKey.Text
                 lblTarget.Text = "انٽر"
             Case Else
-                lblTarget.Text = rICHtARGET.SelectedText
+                lblTarget.Text = RichTarget.SelectedText
         End Select
 
 
-        Dim i As Integer
-        i = Len(RichTextBox2.Text)
         ' The passage is done once the copied text is as long as the whole passage.
-        If i >= Len(rICHtARGET.Text) Then
+        If Len(RichTextBox2.Text) >= Len(RichTarget.Text) Then
             MsgBox("You have worked")
             TmrBasicTextFocus.Enabled = False
             Label2.Visible = True
@@ -164,38 +162,38 @@ Public Class Style2
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        txtBasictext.Enabled = False
+        txtBasicText.Enabled = False
         TmrBasicTextFocus.Enabled = False
         Button4.Visible = True
         RichTextBox2.Text = ""
         Nxt = 1
-        Select Case Litretno
+        Select Case LiteratureNo
             ' Going forward from 7 wraps to 1.
             Case Is > 6
-                Litretno = 1
+                LiteratureNo = 1
             Case Else
-                Litretno = Litretno + 1
+                LiteratureNo = LiteratureNo + 1
         End Select
-        Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"
-        rICHtARGET.LoadFile(path)
-        rICHtARGET.RightToLeft = Windows.Forms.RightToLeft.Yes
+        Dim path As String = Application.StartupPath & "\literature" & LiteratureNo & ".rtf"
+        RichTarget.LoadFile(path)
+        RichTarget.RightToLeft = Windows.Forms.RightToLeft.Yes
         RichTextBox2.RightToLeft = Windows.Forms.RightToLeft.Yes
     End Sub
 
     Private Sub Style2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Holds a line break, the single character rich text keeps for one, so the Enter key can be
         ' named in the target and wrong-key labels.
-        tXTrETURNKEY.Text = ControlChars.Lf
-        Litretno = 1
-        ' Passages are read from litrature1.rtf to litrature7.rtf in the startup folder.
-        Dim path As String = Application.StartupPath & "\litrature" & Litretno & ".rtf"
-        rICHtARGET.LoadFile(path)
+        txtReturnKey.Text = ControlChars.Lf
+        LiteratureNo = 1
+        ' Passages are read from literature1.rtf to literature7.rtf in the startup folder.
+        Dim path As String = Application.StartupPath & "\literature" & LiteratureNo & ".rtf"
+        RichTarget.LoadFile(path)
         
-        rICHtARGET.RightToLeft = Windows.Forms.RightToLeft.Yes
+        RichTarget.RightToLeft = Windows.Forms.RightToLeft.Yes
         RichTextBox2.RightToLeft = Windows.Forms.RightToLeft.Yes
         Nxt = 1
 
-        txtBasictext.Focus()
+        txtBasicText.Focus()
 
     End Sub
 
