@@ -1,7 +1,7 @@
 Option Explicit On
 Option Strict On
 Imports System
-Imports System.math
+Imports System.Math
 Imports System.Data
 Imports System.Data.OleDb
 ''' <summary>
@@ -75,7 +75,7 @@ Public Class Game1
             slow = slow + 1
             fast = fast + 2
             high = high + 3
-            Label3.Text = CStr(0)
+            Label3.Text = "0"
         End If
 
         ' Game ends at 500 correct, 30 wrong or 20 missed.
@@ -98,32 +98,30 @@ Public Class Game1
     End Sub
 
 
-    Dim Sttrr As String
-    Dim Nxxtt As Integer
-    Private Sub Game2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Dim StageNo As String
+    Dim Nxt As Integer
+    Private Sub Game1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ScoreSql must be set before Load_Score_Database builds the adapter from it. The binding
         ' must also exist before LblStage2.Text is read below, because that text is the stage.
         ScoreSql = "Select * from ScoreTable where AcName = ?"
         Load_Score_Database()
         Bind_ScoreDatabase()
 
-        Sttrr = LblStage2.Text
-        Dim X As Integer
-        X = Len(Sttrr)
+        StageNo = LblStage2.Text
         ' A 12-character stage text gives a two-character stage from position 9. Any other length
-        ' gives one character. If the 9th and 10th characters are "12", Sttrr is "12". The same
+        ' gives one character. If the 9th and 10th characters are "12", StageNo is "12". The same
         ' value picks the preset in loadltrs and the table name Game_exN.
-        If X = 12 Then
-            Sttrr = Microsoft.VisualBasic.Mid(Sttrr, 9, 2)
+        If Len(StageNo) = 12 Then
+            StageNo = Microsoft.VisualBasic.Mid(StageNo, 9, 2)
         Else
-            Sttrr = Microsoft.VisualBasic.Mid(Sttrr, 9, 1)
+            StageNo = Microsoft.VisualBasic.Mid(StageNo, 9, 1)
         End If
 
         loadltrs()
 
         ' Must be assigned before Load_Database, which passes STTSql to the adapter. The stage
         ' text is concatenated into the table name.
-        STTSql = "Select * from Game_ex" & Sttrr & " order By LTrID"
+        STTSql = "Select * from Game_ex" & StageNo & " order By LTrID"
 
         txtfocus.Focus()
         Basictmr1.Enabled = True
@@ -147,7 +145,7 @@ Public Class Game1
     ''' in place. After the first escape or catch, letters come from the database.
     ''' </summary>
     Private Sub loadltrs()
-        Select Case Sttrr
+        Select Case StageNo
             Case "1"
                 lbl_s1.Text = "ا"
                 lbl_s2.Text = "س"

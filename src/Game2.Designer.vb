@@ -39,7 +39,7 @@ Partial Class Game2
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Rich10 = New System.Windows.Forms.Label()
         Me.Rich9 = New System.Windows.Forms.Label()
-        Me.rich8 = New System.Windows.Forms.Label()
+        Me.Rich8 = New System.Windows.Forms.Label()
         Me.Rich7 = New System.Windows.Forms.Label()
         Me.Rich6 = New System.Windows.Forms.Label()
         Me.Rich5 = New System.Windows.Forms.Label()
@@ -196,17 +196,17 @@ Partial Class Game2
         Me.Rich9.Text = "انيس"
         Me.Rich9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'rich8
+        'Rich8
         '
-        Me.rich8.Font = New System.Drawing.Font("MB LateefiM Sattar", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.rich8.ForeColor = System.Drawing.Color.Black
-        Me.rich8.Image = CType(resources.GetObject("rich8.Image"), System.Drawing.Image)
-        Me.rich8.Location = New System.Drawing.Point(142, 35)
-        Me.rich8.Name = "rich8"
-        Me.rich8.Size = New System.Drawing.Size(158, 35)
-        Me.rich8.TabIndex = 19
-        Me.rich8.Text = "انيس"
-        Me.rich8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Rich8.Font = New System.Drawing.Font("MB LateefiM Sattar", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Rich8.ForeColor = System.Drawing.Color.Black
+        Me.Rich8.Image = CType(resources.GetObject("Rich8.Image"), System.Drawing.Image)
+        Me.Rich8.Location = New System.Drawing.Point(142, 35)
+        Me.Rich8.Name = "Rich8"
+        Me.Rich8.Size = New System.Drawing.Size(158, 35)
+        Me.Rich8.TabIndex = 19
+        Me.Rich8.Text = "انيس"
+        Me.Rich8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Rich7
         '
@@ -362,7 +362,7 @@ Partial Class Game2
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Rich10)
         Me.Controls.Add(Me.Rich9)
-        Me.Controls.Add(Me.rich8)
+        Me.Controls.Add(Me.Rich8)
         Me.Controls.Add(Me.Rich7)
         Me.Controls.Add(Me.Rich6)
         Me.Controls.Add(Me.Rich5)
@@ -406,7 +406,7 @@ Partial Class Game2
     Friend WithEvents Rich1 As System.Windows.Forms.Label
     Friend WithEvents Rich10 As System.Windows.Forms.Label
     Friend WithEvents Rich9 As System.Windows.Forms.Label
-    Friend WithEvents rich8 As System.Windows.Forms.Label
+    Friend WithEvents Rich8 As System.Windows.Forms.Label
     Friend WithEvents Rich7 As System.Windows.Forms.Label
     Friend WithEvents Rich6 As System.Windows.Forms.Label
     Friend WithEvents Rich5 As System.Windows.Forms.Label

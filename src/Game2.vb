@@ -22,35 +22,33 @@ Public Class Game2
     Dim ScoreCmb As New OleDbCommandBuilder
     Dim ScoreDt As New DataTable
     Dim ScoreSql As String
-    Dim Sttrr As String
+    Dim StageNo As String
     Dim rndLtr As Integer
     Dim RndTime As Integer
     Dim randObj As New Random()
     Dim pth As String
    
-    Private Sub Game3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Game2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ScoreSql = "Select * from ScoreTable where AcName = ?"
 
         ' The score query must be set and loaded, and LblStage2 bound, before LblStage2.Text is
         ' read below.
         Load_Score_Database()
         Bind_ScoreDatabase()
-        Sttrr = LblStage2.Text
-        Dim l As Integer
-        l = Len(Sttrr)
-        If l = 12 Then
+        StageNo = LblStage2.Text
+        If Len(StageNo) = 12 Then
             ' The stage number is read by position from the bound Stage text: characters 9 and 10
             ' when the text is 12 characters long, otherwise character 9 alone.
-            Sttrr = Mid(Sttrr, 9, 2)
+            StageNo = Mid(StageNo, 9, 2)
 
         Else
-            Sttrr = Mid(Sttrr, 9, 1)
+            StageNo = Mid(StageNo, 9, 1)
 
         End If
 
         ' For stage 3 this selects from Exercise3_2. The stage text must be set before
         ' Load_Database, which builds its adapter from STTSql.
-        STTSql = "Select * from Exercise" + Sttrr + "_2 order By LTrID"
+        STTSql = "Select * from Exercise" + StageNo + "_2 order By LTrID"
         Load_Database()
         ' RichNo picks which of Rich1 to Rich10 is falling. nxt is the 1-based position of the
         ' next letter in the current word, counted the way Mid counts.
@@ -98,7 +96,7 @@ Public Class Game2
         TxtFullTarget.DataBindings.Clear()
         ' The current row of STTDt, as kept by the form's BindingContext, decides the word shown
         ' here. Changing Position is how the game moves to the next word.
-        TxtFullTarget.DataBindings.Add("text", STTDt, "wORDS")
+        TxtFullTarget.DataBindings.Add("text", STTDt, "Words")
 
     End Sub
 
@@ -240,11 +238,11 @@ Public Class Game2
                     TextBox1.Text = ""
                 End If
             Case 8
-                rich8.Text = TxtFullTarget.Text
-                If rich8.Top < 225 Then
-                    rich8.Top = rich8.Top + 25
+                Rich8.Text = TxtFullTarget.Text
+                If Rich8.Top < 225 Then
+                    Rich8.Top = Rich8.Top + 25
                 Else
-                    rich8.ForeColor = Color.Gray
+                    Rich8.ForeColor = Color.Gray
                     RichNo = RichNo + 1
                     Me.BindingContext(STTDt).Position = Me.BindingContext(STTDt).Position + 1
 
@@ -348,7 +346,7 @@ Public Class Game2
                 Case 7
                     Rich7.Top = 35
                 Case 8
-                    rich8.Top = 35
+                    Rich8.Top = 35
                 Case 9
                     Rich9.Top = 35
                 Case 10
