@@ -23,7 +23,7 @@ Partial Class Certificate
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.img2 = New System.Windows.Forms.PictureBox
-        Me.pd2 = New System.Windows.Forms.Button
+        Me.PrintButton = New System.Windows.Forms.Button
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.LBLBalWordsPerMin2 = New System.Windows.Forms.Label
         Me.LBLWordsPerMin2 = New System.Windows.Forms.Label
@@ -35,7 +35,7 @@ Partial Class Certificate
         Me.LBLWrongStroke2 = New System.Windows.Forms.Label
         Me.LBLTotalStroke2 = New System.Windows.Forms.Label
         Me.lblTotalTime2 = New System.Windows.Forms.Label
-        Me.lblstage2 = New System.Windows.Forms.Label
+        Me.LblStage2 = New System.Windows.Forms.Label
         Me.Label13 = New System.Windows.Forms.Label
         Me.LblAcName2 = New System.Windows.Forms.Label
         Me.Label14 = New System.Windows.Forms.Label
@@ -54,15 +54,15 @@ Partial Class Certificate
         Me.img2.TabIndex = 0
         Me.img2.TabStop = False
         '
-        'pd2
+        'PrintButton
         '
-        Me.pd2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pd2.Location = New System.Drawing.Point(246, 509)
-        Me.pd2.Name = "pd2"
-        Me.pd2.Size = New System.Drawing.Size(138, 38)
-        Me.pd2.TabIndex = 1
-        Me.pd2.Text = "پرنٽ ڪريو"
-        Me.pd2.UseVisualStyleBackColor = True
+        Me.PrintButton.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PrintButton.Location = New System.Drawing.Point(246, 509)
+        Me.PrintButton.Name = "PrintButton"
+        Me.PrintButton.Size = New System.Drawing.Size(138, 38)
+        Me.PrintButton.TabIndex = 1
+        Me.PrintButton.Text = "پرنٽ ڪريو"
+        Me.PrintButton.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -162,15 +162,15 @@ Partial Class Certificate
         Me.lblTotalTime2.TabIndex = 0
         Me.lblTotalTime2.Text = "00"
         '
-        'lblstage2
+        'LblStage2
         '
-        Me.lblstage2.BackColor = System.Drawing.Color.Transparent
-        Me.lblstage2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblstage2.Location = New System.Drawing.Point(128, 369)
-        Me.lblstage2.Name = "lblstage2"
-        Me.lblstage2.Size = New System.Drawing.Size(131, 27)
-        Me.lblstage2.TabIndex = 9
-        Me.lblstage2.Text = "00"
+        Me.LblStage2.BackColor = System.Drawing.Color.Transparent
+        Me.LblStage2.Font = New System.Drawing.Font("MB Lateefi", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblStage2.Location = New System.Drawing.Point(128, 369)
+        Me.LblStage2.Name = "LblStage2"
+        Me.LblStage2.Size = New System.Drawing.Size(131, 27)
+        Me.LblStage2.TabIndex = 9
+        Me.LblStage2.Text = "00"
         '
         'Label13
         '
@@ -223,11 +223,11 @@ Partial Class Certificate
         Me.ClientSize = New System.Drawing.Size(665, 550)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.lblstage2)
+        Me.Controls.Add(Me.LblStage2)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.LblAcName2)
         Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.pd2)
+        Me.Controls.Add(Me.PrintButton)
         Me.Controls.Add(Me.img2)
         Me.MaximumSize = New System.Drawing.Size(673, 584)
         Me.MinimumSize = New System.Drawing.Size(673, 584)
@@ -240,7 +240,7 @@ Partial Class Certificate
 
     End Sub
     Friend WithEvents img2 As System.Windows.Forms.PictureBox
-    Friend WithEvents pd2 As System.Windows.Forms.Button
+    Friend WithEvents PrintButton As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents LBLBalWordsPerMin2 As System.Windows.Forms.Label
     Friend WithEvents LBLWordsPerMin2 As System.Windows.Forms.Label
@@ -252,7 +252,7 @@ Partial Class Certificate
     Friend WithEvents LBLWrongStroke2 As System.Windows.Forms.Label
     Friend WithEvents LBLTotalStroke2 As System.Windows.Forms.Label
     Friend WithEvents lblTotalTime2 As System.Windows.Forms.Label
-    Friend WithEvents lblstage2 As System.Windows.Forms.Label
+    Friend WithEvents LblStage2 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents LblAcName2 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label

@@ -19,7 +19,7 @@ Public Class Certificate
             ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, _
             ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
     Dim img As Bitmap
-    Public Function CaptureForm1() As Bitmap
+    Public Function CaptureForm() As Bitmap
         Dim ScreenGraphics As Graphics
         Dim FormGraphics As Graphics
         Dim FormDC As IntPtr
@@ -29,23 +29,21 @@ Public Class Certificate
         FormGraphics = Graphics.FromImage(FormImage)
         ScreenDC = ScreenGraphics.GetHdc
         FormDC = FormGraphics.GetHdc
-        BitBlt(FormDC, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, ScreenDC, 0, 0, &HCC0020)
+        BitBlt(FormDC, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, ScreenDC, 0, 0, CopyPixelOperation.SourceCopy)
         ' Both device contexts must be released before the bitmap is saved or either Graphics is
         ' used again.
         ScreenGraphics.ReleaseHdc(ScreenDC)
         FormGraphics.ReleaseHdc(FormDC)
         ScreenGraphics.Dispose()
         FormGraphics.Dispose()
-        FormImage.Save(IO.Path.Combine(IO.Path.GetTempPath(), "abc.bmp"))
+        FormImage.Save(IO.Path.Combine(IO.Path.GetTempPath(), "Certificate.bmp"))
         Return FormImage
     End Function
 
 
     Private WithEvents pd As System.Drawing.Printing.PrintDocument
     Public Sub pd_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pd.PrintPage
-        Dim printx As Integer = e.MarginBounds.X
-        Dim printy As Integer = e.MarginBounds.Y
-        e.Graphics.DrawImage(img, printx, printy)
+        e.Graphics.DrawImage(img, e.MarginBounds.X, e.MarginBounds.Y)
         e.HasMorePages = False
     End Sub
 
@@ -64,39 +62,38 @@ Public Class Certificate
         Call Bind_ScoreDatabase()
     End Sub
     Private Sub Bind_ScoreDatabase()
-        lblstage2.DataBindings.Clear()
-        ' Bound labels show the table's current row, the first one after Fill. Column names are
-        ' matched without regard to case.
-        lblstage2.DataBindings.Add("text", ScoreDt, "Stage")
+        LblStage2.DataBindings.Clear()
+        ' Bound labels show the table's current row, the first one after Fill.
+        LblStage2.DataBindings.Add("text", ScoreDt, "Stage")
         LblAcName2.DataBindings.Clear()
-        LblAcName2.DataBindings.Add("text", ScoreDt, "acnAME")
+        LblAcName2.DataBindings.Add("text", ScoreDt, "AcName")
         lblTotalTime2.DataBindings.Clear()
-        lblTotalTime2.DataBindings.Add("text", ScoreDt, "tOTALtIME")
+        lblTotalTime2.DataBindings.Add("text", ScoreDt, "TotalTime")
         LBLTotalStroke2.DataBindings.Clear()
-        LBLTotalStroke2.DataBindings.Add("text", ScoreDt, "tOTALSTROKE")
+        LBLTotalStroke2.DataBindings.Add("text", ScoreDt, "TotalStroke")
         LBLWrongStroke2.DataBindings.Clear()
-        LBLWrongStroke2.DataBindings.Add("text", ScoreDt, "wRONGsTROKE")
+        LBLWrongStroke2.DataBindings.Add("text", ScoreDt, "WrongStroke")
         LBLRightStroke2.DataBindings.Clear()
-        LBLRightStroke2.DataBindings.Add("text", ScoreDt, "RIGHTSTROKE")
+        LBLRightStroke2.DataBindings.Add("text", ScoreDt, "RightStroke")
         LBLAccuracy2.DataBindings.Clear()
         LBLAccuracy2.DataBindings.Add("text", ScoreDt, "Accuracy")
         LBLLtrsPerSec2.DataBindings.Clear()
-        LBLLtrsPerSec2.DataBindings.Add("text", ScoreDt, "lTRSpERSEC")
+        LBLLtrsPerSec2.DataBindings.Add("text", ScoreDt, "LtrsPerSec")
         LBLLtrsPerMin2.DataBindings.Clear()
-        LBLLtrsPerMin2.DataBindings.Add("text", ScoreDt, "LTRSpERMIN")
+        LBLLtrsPerMin2.DataBindings.Add("text", ScoreDt, "LtrsPerMin")
         LBLBalLtrsPerMin2.DataBindings.Clear()
-        LBLBalLtrsPerMin2.DataBindings.Add("text", ScoreDt, "bALlTRSpERmIN")
+        LBLBalLtrsPerMin2.DataBindings.Add("text", ScoreDt, "BalLtrsPerMin")
         LBLWordsPerMin2.DataBindings.Clear()
-        LBLWordsPerMin2.DataBindings.Add("text", ScoreDt, "wORDSpERmIN")
+        LBLWordsPerMin2.DataBindings.Add("text", ScoreDt, "WordsPerMin")
         LBLBalWordsPerMin2.DataBindings.Clear()
-        LBLBalWordsPerMin2.DataBindings.Add("text", ScoreDt, "bALwORDSpERmIN")
+        LBLBalWordsPerMin2.DataBindings.Add("text", ScoreDt, "BalWordsPerMin")
     End Sub
 
-    Private Sub pd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pd2.Click
+    Private Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         ' The buttons are hidden first because the capture copies the form's painted pixels.
-        pd2.Visible = False
+        PrintButton.Visible = False
         Button1.Visible = False
-        img = CaptureForm1()
+        img = CaptureForm()
         ' Because pd is WithEvents, the new instance is handled by pd_PrintPage, which draws img.
         ' img must therefore be set before Print.
         pd = New PrintDocument
@@ -110,8 +107,8 @@ Public Class Certificate
         ' from img2's corner.
         LblAcName2.Parent = img2
         LblAcName2.BackColor = Color.Transparent
-        lblstage2.Parent = img2
-        lblstage2.BackColor = Color.Transparent
+        LblStage2.Parent = img2
+        LblStage2.BackColor = Color.Transparent
         Label13.Parent = img2
         Label13.BackColor = Color.Transparent
         Label14.Parent = img2

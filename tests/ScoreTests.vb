@@ -43,7 +43,7 @@ Public Class ScoreTests
         SignIn(name).Button6.PerformClick()
         Dim f As Certificate = Forms.Certificate
         Assert.AreEqual(name, f.LblAcName2.Text)
-        Assert.AreEqual("Exercise1_2", f.lblstage2.Text)
+        Assert.AreEqual("Exercise1_2", f.LblStage2.Text)
         Assert.AreEqual("1", f.LBLTotalStroke2.Text)
         Assert.AreEqual("12", f.LBLBalWordsPerMin2.Text)
         Assert.AreEqual("12", f.Label14.Text)
@@ -58,7 +58,7 @@ Public Class ScoreTests
         Dim folder As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = "/proc"
         Try
-            Forms.Certificate.pd2.PerformClick()
+            Forms.Certificate.PrintButton.PerformClick()
         Finally
             Environment.CurrentDirectory = folder
         End Try
